@@ -21,6 +21,842 @@ namespace BAHART5132Lib
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
         [DispId(((int)(-552)))]
         void AboutBox();
+        
+        [DispId(((int)(-518)))]
+        string Caption
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(-518)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(-518)))]
+            set;
+        }
+        
+        [DispId(((int)(0)))]
+        string _Caption
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(0)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(0)))]
+            set;
+        }
+        
+        [DispId(((int)(1)))]
+        short cComPort
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(1)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(1)))]
+            set;
+        }
+        
+        [DispId(((int)(2)))]
+        short cComError
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(2)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(2)))]
+            set;
+        }
+        
+        [DispId(((int)(3)))]
+        short cAddrMode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(3)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(3)))]
+            set;
+        }
+        
+        [DispId(((int)(4)))]
+        short cBusy
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(4)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(4)))]
+            set;
+        }
+        
+        [DispId(((int)(5)))]
+        short cComResult
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(5)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(5)))]
+            set;
+        }
+        
+        [DispId(((int)(6)))]
+        short cComState
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(6)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(6)))]
+            set;
+        }
+        
+        [DispId(((int)(7)))]
+        short cDbFlags
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(7)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(7)))]
+            set;
+        }
+        
+        [DispId(((int)(8)))]
+        short cDoCommand
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(8)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(8)))]
+            set;
+        }
+        
+        [DispId(((int)(9)))]
+        short cNoPreambles
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(9)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(9)))]
+            set;
+        }
+        
+        [DispId(((int)(10)))]
+        short cPollAddress
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(10)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(10)))]
+            set;
+        }
+        
+        [DispId(((int)(11)))]
+        short cRcvLen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(11)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(11)))]
+            set;
+        }
+        
+        [DispId(((int)(12)))]
+        short cResponse1
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(12)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(12)))]
+            set;
+        }
+        
+        [DispId(((int)(13)))]
+        short cResponse2
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(13)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(13)))]
+            set;
+        }
+        
+        [DispId(((int)(14)))]
+        short p00DeviceID
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(14)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(14)))]
+            set;
+        }
+        
+        [DispId(((int)(15)))]
+        int p00DeviceNumber
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(15)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(15)))]
+            set;
+        }
+        
+        [DispId(((int)(16)))]
+        short p00HardwRev
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(16)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(16)))]
+            set;
+        }
+        
+        [DispId(((int)(17)))]
+        short p00SoftwRev
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(17)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(17)))]
+            set;
+        }
+        
+        [DispId(((int)(18)))]
+        short p00VendorID
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(18)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(18)))]
+            set;
+        }
+        
+        [DispId(((int)(19)))]
+        float p01Pv
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(19)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(19)))]
+            set;
+        }
+        
+        [DispId(((int)(20)))]
+        short p01PvUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(20)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(20)))]
+            set;
+        }
+        
+        [DispId(((int)(21)))]
+        short cAction
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(21)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(21)))]
+            set;
+        }
+        
+        [DispId(((int)(22)))]
+        float p02Current
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(22)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(22)))]
+            set;
+        }
+        
+        [DispId(((int)(23)))]
+        float p02Percent
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(23)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(23)))]
+            set;
+        }
+        
+        [DispId(((int)(24)))]
+        float p03Pv1
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(24)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(24)))]
+            set;
+        }
+        
+        [DispId(((int)(25)))]
+        short p03Pv1Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(25)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(25)))]
+            set;
+        }
+        
+        [DispId(((int)(26)))]
+        float p03Pv2
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(26)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(26)))]
+            set;
+        }
+        
+        [DispId(((int)(27)))]
+        short p03Pv2Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(27)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(27)))]
+            set;
+        }
+        
+        [DispId(((int)(28)))]
+        float p03Pv3
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(28)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(28)))]
+            set;
+        }
+        
+        [DispId(((int)(29)))]
+        short p03Pv3Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(29)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(29)))]
+            set;
+        }
+        
+        [DispId(((int)(30)))]
+        float p03Pv4
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(30)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(30)))]
+            set;
+        }
+        
+        [DispId(((int)(31)))]
+        short p03Pv4Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(31)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(31)))]
+            set;
+        }
+        
+        [DispId(((int)(32)))]
+        string p12Message
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(32)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(32)))]
+            set;
+        }
+        
+        [DispId(((int)(33)))]
+        short p13DateDay
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(33)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(33)))]
+            set;
+        }
+        
+        [DispId(((int)(34)))]
+        short p13DateMonth
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(34)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(34)))]
+            set;
+        }
+        
+        [DispId(((int)(35)))]
+        short p13DateYear
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(35)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(35)))]
+            set;
+        }
+        
+        [DispId(((int)(36)))]
+        string p13Descriptor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(36)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(36)))]
+            set;
+        }
+        
+        [DispId(((int)(37)))]
+        string p13TagName
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(37)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(37)))]
+            set;
+        }
+        
+        [DispId(((int)(38)))]
+        float p14LoSensLimit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(38)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(38)))]
+            set;
+        }
+        
+        [DispId(((int)(39)))]
+        float p14MinSpan
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(39)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(39)))]
+            set;
+        }
+        
+        [DispId(((int)(40)))]
+        short p14SensLimUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(40)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(40)))]
+            set;
+        }
+        
+        [DispId(((int)(41)))]
+        int p14SensSerNum
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(41)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(41)))]
+            set;
+        }
+        
+        [DispId(((int)(42)))]
+        float p14UpSensLimit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(42)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(42)))]
+            set;
+        }
+        
+        [DispId(((int)(43)))]
+        short p15AlmSelCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(43)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(43)))]
+            set;
+        }
+        
+        [DispId(((int)(44)))]
+        float p15Damping
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(44)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(44)))]
+            set;
+        }
+        
+        [DispId(((int)(45)))]
+        short p15LabDistCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(45)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(45)))]
+            set;
+        }
+        
+        [DispId(((int)(46)))]
+        float p15LoRange
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(46)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(46)))]
+            set;
+        }
+        
+        [DispId(((int)(47)))]
+        short p15RangeUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(47)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(47)))]
+            set;
+        }
+        
+        [DispId(((int)(48)))]
+        float p15UpRange
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(48)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(48)))]
+            set;
+        }
+        
+        [DispId(((int)(49)))]
+        short p15XferFuncCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(49)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(49)))]
+            set;
+        }
+        
+        [DispId(((int)(50)))]
+        short cNoRetries
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(50)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(50)))]
+            set;
+        }
+        
+        [DispId(((int)(51)))]
+        short p15WriteProtCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(51)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(51)))]
+            set;
+        }
+        
+        [DispId(((int)(52)))]
+        string p00sVendor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(52)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(52)))]
+            set;
+        }
+        
+        [DispId(((int)(53)))]
+        string p01sPvUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(53)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(53)))]
+            set;
+        }
+        
+        [DispId(((int)(54)))]
+        string p03sPv1Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(54)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(54)))]
+            set;
+        }
+        
+        [DispId(((int)(55)))]
+        string p03sPv2Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(55)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(55)))]
+            set;
+        }
+        
+        [DispId(((int)(56)))]
+        string p03sPv3Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(56)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(56)))]
+            set;
+        }
+        
+        [DispId(((int)(57)))]
+        string p14sSensLimUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(57)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(57)))]
+            set;
+        }
+        
+        [DispId(((int)(58)))]
+        string p15sRangeUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(58)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(58)))]
+            set;
+        }
+        
+        [DispId(((int)(59)))]
+        short p00HartFlags
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(59)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(59)))]
+            set;
+        }
+        
+        [DispId(((int)(60)))]
+        short p00DevRev
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(60)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(60)))]
+            set;
+        }
+        
+        [DispId(((int)(67)))]
+        float xFloat
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(67)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(67)))]
+            set;
+        }
+        
+        [DispId(((int)(68)))]
+        short xInt16
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(68)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(68)))]
+            set;
+        }
+        
+        [DispId(((int)(69)))]
+        int xInt24
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(69)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(69)))]
+            set;
+        }
+        
+        [DispId(((int)(70)))]
+        short xInt8
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(70)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(70)))]
+            set;
+        }
+        
+        [DispId(((int)(71)))]
+        int xInt32
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(71)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(71)))]
+            set;
+        }
+        
+        [DispId(((int)(72)))]
+        string xPackedASCII
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(72)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(72)))]
+            set;
+        }
+        
+        [DispId(((int)(61)))]
+        short xReqLen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(61)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(61)))]
+            set;
+        }
+        
+        [DispId(((int)(62)))]
+        short xOffset
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(62)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(62)))]
+            set;
+        }
+        
+        [DispId(((int)(73)))]
+        string xString
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(73)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(73)))]
+            set;
+        }
+        
+        [DispId(((int)(63)))]
+        string p03sPv4Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(63)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(63)))]
+            set;
+        }
+        
+        [DispId(((int)(64)))]
+        short xPackedASCIILen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(64)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(64)))]
+            set;
+        }
+        
+        [DispId(((int)(65)))]
+        short xStringLen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(65)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(65)))]
+            set;
+        }
+        
+        [DispId(((int)(74)))]
+        string xUnitString
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(74)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(74)))]
+            set;
+        }
+        
+        [DispId(((int)(66)))]
+        short cFrameAlyst
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(66)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(66)))]
+            set;
+        }
     }
     
     [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl)]
@@ -39,6 +875,859 @@ namespace BAHART5132Lib
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
         [DispId(((int)(-552)))]
         public virtual extern void AboutBox();
+
+        [DispId(((int)(-518)))]
+        public virtual extern string Caption
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(-518)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(-518)))]
+            set;
+        }
+
+        [DispId(((int)(0)))]
+        public virtual extern string _Caption
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(0)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(0)))]
+            set;
+        }
+
+        [DispId(((int)(1)))]
+        public virtual extern short cComPort
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(1)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(1)))]
+            set;
+        }
+
+        [DispId(((int)(2)))]
+        public virtual extern short cComError
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(2)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(2)))]
+            set;
+        }
+
+        [DispId(((int)(3)))]
+        public virtual extern short cAddrMode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(3)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(3)))]
+            set;
+        }
+
+        [DispId(((int)(4)))]
+        public virtual extern short cBusy
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(4)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(4)))]
+            set;
+        }
+
+        [DispId(((int)(5)))]
+        public virtual extern short cComResult
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(5)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(5)))]
+            set;
+        }
+
+        [DispId(((int)(6)))]
+        public virtual extern short cComState
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(6)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(6)))]
+            set;
+        }
+
+        [DispId(((int)(7)))]
+        public virtual extern short cDbFlags
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(7)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(7)))]
+            set;
+        }
+
+        [DispId(((int)(8)))]
+        public virtual extern short cDoCommand
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(8)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(8)))]
+            set;
+        }
+
+        [DispId(((int)(9)))]
+        public virtual extern short cNoPreambles
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(9)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(9)))]
+            set;
+        }
+
+        [DispId(((int)(10)))]
+        public virtual extern short cPollAddress
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(10)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(10)))]
+            set;
+        }
+
+        [DispId(((int)(11)))]
+        public virtual extern short cRcvLen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(11)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(11)))]
+            set;
+        }
+
+        [DispId(((int)(12)))]
+        public virtual extern short cResponse1
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(12)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(12)))]
+            set;
+        }
+
+        [DispId(((int)(13)))]
+        public virtual extern short cResponse2
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(13)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(13)))]
+            set;
+        }
+
+        [DispId(((int)(14)))]
+        public virtual extern short p00DeviceID
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(14)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(14)))]
+            set;
+        }
+
+        [DispId(((int)(15)))]
+        public virtual extern int p00DeviceNumber
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(15)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(15)))]
+            set;
+        }
+
+        [DispId(((int)(16)))]
+        public virtual extern short p00HardwRev
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(16)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(16)))]
+            set;
+        }
+
+        [DispId(((int)(17)))]
+        public virtual extern short p00SoftwRev
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(17)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(17)))]
+            set;
+        }
+
+        [DispId(((int)(18)))]
+        public virtual extern short p00VendorID
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(18)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(18)))]
+            set;
+        }
+
+        [DispId(((int)(19)))]
+        public virtual extern float p01Pv
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(19)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(19)))]
+            set;
+        }
+
+        [DispId(((int)(20)))]
+        public virtual extern short p01PvUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(20)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(20)))]
+            set;
+        }
+
+        [DispId(((int)(21)))]
+        public virtual extern short cAction
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(21)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(21)))]
+            set;
+        }
+
+        [DispId(((int)(22)))]
+        public virtual extern float p02Current
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(22)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(22)))]
+            set;
+        }
+
+        [DispId(((int)(23)))]
+        public virtual extern float p02Percent
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(23)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(23)))]
+            set;
+        }
+
+        [DispId(((int)(24)))]
+        public virtual extern float p03Pv1
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(24)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(24)))]
+            set;
+        }
+
+        [DispId(((int)(25)))]
+        public virtual extern short p03Pv1Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(25)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(25)))]
+            set;
+        }
+
+        [DispId(((int)(26)))]
+        public virtual extern float p03Pv2
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(26)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(26)))]
+            set;
+        }
+
+        [DispId(((int)(27)))]
+        public virtual extern short p03Pv2Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(27)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(27)))]
+            set;
+        }
+
+        [DispId(((int)(28)))]
+        public virtual extern float p03Pv3
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(28)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(28)))]
+            set;
+        }
+
+        [DispId(((int)(29)))]
+        public virtual extern short p03Pv3Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(29)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(29)))]
+            set;
+        }
+
+        [DispId(((int)(30)))]
+        public virtual extern float p03Pv4
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(30)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(30)))]
+            set;
+        }
+
+        [DispId(((int)(31)))]
+        public virtual extern short p03Pv4Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(31)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(31)))]
+            set;
+        }
+
+        [DispId(((int)(32)))]
+        public virtual extern string p12Message
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(32)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(32)))]
+            set;
+        }
+
+        [DispId(((int)(33)))]
+        public virtual extern short p13DateDay
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(33)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(33)))]
+            set;
+        }
+
+        [DispId(((int)(34)))]
+        public virtual extern short p13DateMonth
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(34)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(34)))]
+            set;
+        }
+
+        [DispId(((int)(35)))]
+        public virtual extern short p13DateYear
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(35)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(35)))]
+            set;
+        }
+
+        [DispId(((int)(36)))]
+        public virtual extern string p13Descriptor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(36)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(36)))]
+            set;
+        }
+
+        [DispId(((int)(37)))]
+        public virtual extern string p13TagName
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(37)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(37)))]
+            set;
+        }
+
+        [DispId(((int)(38)))]
+        public virtual extern float p14LoSensLimit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(38)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(38)))]
+            set;
+        }
+
+        [DispId(((int)(39)))]
+        public virtual extern float p14MinSpan
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(39)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(39)))]
+            set;
+        }
+
+        [DispId(((int)(40)))]
+        public virtual extern short p14SensLimUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(40)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(40)))]
+            set;
+        }
+
+        [DispId(((int)(41)))]
+        public virtual extern int p14SensSerNum
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(41)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(41)))]
+            set;
+        }
+
+        [DispId(((int)(42)))]
+        public virtual extern float p14UpSensLimit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(42)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(42)))]
+            set;
+        }
+
+        [DispId(((int)(43)))]
+        public virtual extern short p15AlmSelCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(43)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(43)))]
+            set;
+        }
+
+        [DispId(((int)(44)))]
+        public virtual extern float p15Damping
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(44)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(44)))]
+            set;
+        }
+
+        [DispId(((int)(45)))]
+        public virtual extern short p15LabDistCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(45)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(45)))]
+            set;
+        }
+
+        [DispId(((int)(46)))]
+        public virtual extern float p15LoRange
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(46)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(46)))]
+            set;
+        }
+
+        [DispId(((int)(47)))]
+        public virtual extern short p15RangeUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(47)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(47)))]
+            set;
+        }
+
+        [DispId(((int)(48)))]
+        public virtual extern float p15UpRange
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(48)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(48)))]
+            set;
+        }
+
+        [DispId(((int)(49)))]
+        public virtual extern short p15XferFuncCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(49)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(49)))]
+            set;
+        }
+
+        [DispId(((int)(50)))]
+        public virtual extern short cNoRetries
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(50)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(50)))]
+            set;
+        }
+
+        [DispId(((int)(51)))]
+        public virtual extern short p15WriteProtCode
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(51)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(51)))]
+            set;
+        }
+
+        [DispId(((int)(52)))]
+        public virtual extern string p00sVendor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(52)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(52)))]
+            set;
+        }
+
+        [DispId(((int)(53)))]
+        public virtual extern string p01sPvUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(53)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(53)))]
+            set;
+        }
+
+        [DispId(((int)(54)))]
+        public virtual extern string p03sPv1Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(54)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(54)))]
+            set;
+        }
+
+        [DispId(((int)(55)))]
+        public virtual extern string p03sPv2Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(55)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(55)))]
+            set;
+        }
+
+        [DispId(((int)(56)))]
+        public virtual extern string p03sPv3Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(56)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(56)))]
+            set;
+        }
+
+        [DispId(((int)(57)))]
+        public virtual extern string p14sSensLimUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(57)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(57)))]
+            set;
+        }
+
+        [DispId(((int)(58)))]
+        public virtual extern string p15sRangeUnit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(58)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(58)))]
+            set;
+        }
+
+        [DispId(((int)(59)))]
+        public virtual extern short p00HartFlags
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(59)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(59)))]
+            set;
+        }
+
+        [DispId(((int)(60)))]
+        public virtual extern short p00DevRev
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(60)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(60)))]
+            set;
+        }
+
+        [DispId(((int)(67)))]
+        public virtual extern float xFloat
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(67)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(67)))]
+            set;
+        }
+
+        [DispId(((int)(68)))]
+        public virtual extern short xInt16
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(68)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(68)))]
+            set;
+        }
+
+        [DispId(((int)(69)))]
+        public virtual extern int xInt24
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(69)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(69)))]
+            set;
+        }
+
+        [DispId(((int)(70)))]
+        public virtual extern short xInt8
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(70)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(70)))]
+            set;
+        }
+
+        [DispId(((int)(71)))]
+        public virtual extern int xInt32
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(71)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(71)))]
+            set;
+        }
+
+        [DispId(((int)(72)))]
+        public virtual extern string xPackedASCII
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(72)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(72)))]
+            set;
+        }
+
+        [DispId(((int)(61)))]
+        public virtual extern short xReqLen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(61)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(61)))]
+            set;
+        }
+
+        [DispId(((int)(62)))]
+        public virtual extern short xOffset
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(62)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(62)))]
+            set;
+        }
+
+        [DispId(((int)(73)))]
+        public virtual extern string xString
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(73)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(73)))]
+            set;
+        }
+
+        [DispId(((int)(63)))]
+        public virtual extern string p03sPv4Unit
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(63)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(63)))]
+            set;
+        }
+
+        [DispId(((int)(64)))]
+        public virtual extern short xPackedASCIILen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(64)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(64)))]
+            set;
+        }
+
+        [DispId(((int)(65)))]
+        public virtual extern short xStringLen
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(65)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(65)))]
+            set;
+        }
+
+        [DispId(((int)(74)))]
+        public virtual extern string xUnitString
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(74)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(74)))]
+            set;
+        }
+
+        [DispId(((int)(66)))]
+        public virtual extern short cFrameAlyst
+        {
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(66)))]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+            [DispId(((int)(66)))]
+            set;
+        }
+
+        public virtual extern event _DBahart5132Events_xPropertyChangedEventHandler xPropertyChanged;
+
+        public virtual extern event _DBahart5132Events_ResultEventHandler Result;
+
+        public virtual extern event _DBahart5132Events_BusyEventHandler Busy;
+
+        public virtual extern event _DBahart5132Events_FrameAlystEndEventHandler FrameAlystEnd;
+
+        public virtual extern event _DBahart5132Events_NotifyEventHandler Notify;
+    }
+    
+    [ComImport()]
+    [Guid("07599EC1-CE30-11D1-AFB8-000000000000")]
+    [CoClass(typeof(Bahart5132Class))]
+    public interface Bahart5132 : _DBahart5132, _DBahart5132Events_Event
+    {
     }
     
     [TypeLibType(TypeLibTypeFlags.FDispatchable)]
@@ -66,6 +1755,22 @@ namespace BAHART5132Lib
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
         [DispId(((int)(5)))]
         void Notify(ref short WhatEvent);
+    }
+    
+    [ComEventInterface(typeof(_DBahart5132Events), typeof(_DBahart5132Events_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DBahart5132Events_Event
+    {
+        event _DBahart5132Events_xPropertyChangedEventHandler xPropertyChanged;
+        
+        event _DBahart5132Events_ResultEventHandler Result;
+        
+        event _DBahart5132Events_BusyEventHandler Busy;
+        
+        event _DBahart5132Events_FrameAlystEndEventHandler FrameAlystEnd;
+        
+        event _DBahart5132Events_NotifyEventHandler Notify;
     }
     
     [ComVisible(false)]
@@ -475,6 +2180,76 @@ namespace BAHART5132Lib
             this.Finalize();
             System.GC.SuppressFinalize(this);
         }
+    }
+
+    internal sealed partial class _DBahart5132Events_EventProvider
+    {
+        event _DBahart5132Events_xPropertyChangedEventHandler _DBahart5132Events_Event.xPropertyChanged
+        {
+            add { add_xPropertyChanged(value); }
+            remove { remove_xPropertyChanged(value); }
+        }
+        
+        event _DBahart5132Events_ResultEventHandler _DBahart5132Events_Event.Result
+        {
+            add { add_Result(value); }
+            remove { remove_Result(value); }
+        }
+        
+        event _DBahart5132Events_BusyEventHandler _DBahart5132Events_Event.Busy
+        {
+            add { add_Busy(value); }
+            remove { remove_Busy(value); }
+        }
+        
+        event _DBahart5132Events_FrameAlystEndEventHandler _DBahart5132Events_Event.FrameAlystEnd
+        {
+            add { add_FrameAlystEnd(value); }
+            remove { remove_FrameAlystEnd(value); }
+        }
+        
+        event _DBahart5132Events_NotifyEventHandler _DBahart5132Events_Event.Notify
+        {
+            add { add_Notify(value); }
+            remove { remove_Notify(value); }
+        }
+        
+#pragma warning disable 465 // the generated event provider names its release method Finalize; Dispose calls it
+        public void Finalize()
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if ((m_ConnectionPoint != null))
+                {
+                    foreach (_DBahart5132Events_SinkHelper tmp in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception)
+            {
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+#pragma warning restore 465
+    }
+    
+    public enum ActionEnum
+    {
+        bcRHE12xn = 12,
+    }
+    
+    public enum ComResultEnum
+    {
+        RD_AVAILABLE = 1,
     }
 
 }

@@ -1262,6 +1262,44 @@ namespace AxBAHART5132Lib
 			ocx.AboutBox();
 		}
 
+		protected override void SetVisibleCore(bool value)
+		{
+			try 
+			{
+				base.SetVisibleCore(value);
+			}
+			catch (NotImplementedException)
+			{
+				// AxHost without ActiveX support (Mono) can't show or hide the control: it has no window anyway.
+			}
+		}
+
+		protected override void CreateHandle()
+		{
+			try 
+			{
+				base.CreateHandle();
+			}
+			catch (NotSupportedException)
+			{
+				// No ActiveX hosting (Mono): the class registered under the control's ProgId stands in for
+				// the control, and its events reach the multicaster directly (there is no connection point).
+				if (ocx == null)
+				{
+					ocx = (BAHART5132Lib._DBahart5132) Microsoft.VisualBasic.Interaction.CreateObject("BAHART5132Lib.Bahart5132", "");
+					eventMulticaster = new AxBahart5132EventMulticaster(this);
+					BAHART5132Lib._DBahart5132Events_Event events = (BAHART5132Lib._DBahart5132Events_Event) ocx;
+					events.xPropertyChanged += eventMulticaster.xPropertyChanged;
+					events.Result += eventMulticaster.Result;
+					events.Busy += eventMulticaster.Busy;
+					events.FrameAlystEnd += eventMulticaster.FrameAlystEnd;
+					events.Notify += eventMulticaster.Notify;
+				}
+				// A windowless AxHost among the form's controls fails on mnemonics (Alt+letter).
+				if (Parent != null) Parent.Controls.Remove(this);
+			}
+		}
+
 		protected override void CreateSink()
 		{
 			try 

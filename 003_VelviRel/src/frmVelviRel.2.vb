@@ -5,33 +5,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Friend Class frmVelviRel
 	Inherits System.Windows.Forms.Form
 
-    Public WithEvents Timer1 As System.Windows.Forms.Timer
-    Public WithEvents HART As AxBAHART5132Lib.AxBahart5132
-    Public WithEvents lblState As System.Windows.Forms.Label
-    Public WithEvents cmbComPort As System.Windows.Forms.ComboBox
-    Public WithEvents cmdStop As System.Windows.Forms.Button
-    Public WithEvents cmdStart As System.Windows.Forms.Button
-    Public WithEvents txtYear As System.Windows.Forms.TextBox
-    Public WithEvents txtMonth As System.Windows.Forms.TextBox
-    Public WithEvents txtDay As System.Windows.Forms.TextBox
-    Public WithEvents txtDescriptor As System.Windows.Forms.TextBox
-    Public WithEvents txtTagName As System.Windows.Forms.TextBox
-    Public WithEvents txtMessage As System.Windows.Forms.TextBox
-    Public WithEvents cmdSignal As System.Windows.Forms.Button
-    Public WithEvents txtSensLimitUnit As System.Windows.Forms.TextBox
-    Public WithEvents txtMinSpan As System.Windows.Forms.TextBox
-    Public WithEvents lblSerialNumber As System.Windows.Forms.Label
-    Public WithEvents lblLoLimit As System.Windows.Forms.Label
-    Public WithEvents lblHiLimit As System.Windows.Forms.Label
-    Public WithEvents lblUnit6 As System.Windows.Forms.Label
-    Public WithEvents lblMinimumSpan As System.Windows.Forms.Label
-    Public WithEvents picLogo As System.Windows.Forms.PictureBox
-
-    Private m_bFormLoaded As Boolean
-    Private m_iComPortInUse As Integer
-    Private m_lComPortsPC As ArrayList
-    Private m_bFoundPollingAddress As Boolean
-
     Private Sub cmbComPort_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbComPort.SelectedIndexChanged
 
         Dim str_temp As String = ""

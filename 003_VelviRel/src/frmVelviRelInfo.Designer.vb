@@ -67,7 +67,6 @@ Partial Class frmVelviRelInfo
 	Me.ClientSize = New System.Drawing.Size(236, 83)
 	Me.Controls.Add(prgProgress)
 	Me.Controls.Add(lblVelviRelInfo)
-	Me.Cursor = System.Windows.Forms.Cursors.Default
 	Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
 	Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 	Me.Location = New System.Drawing.Point(3, 21)
