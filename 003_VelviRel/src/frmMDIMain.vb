@@ -92,7 +92,7 @@ Try
         Dim fOpen As Form
         Dim size As Drawing.Size
 510:    For Each fOpen In My.Application.OpenForms
-15:            If Not fOpen.Tag.Equals(Tag) Then
+15:            If Not Object.Equals(fOpen.Tag, Tag) Then
                 ' A form with no MaximumSize set reports 0 x 0, and the form is then sized from
                 ' that.
                 size = fOpen.MaximumSize
