@@ -1,0 +1,116 @@
+''' <summary>
+''' Start-up, the window, file and help menus, the login in front of the RAM window, and error reporting.
+''' </summary>
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub StartShowsSplashThenMainWindowAndCommunicatorWithTextsFromEnglishIni()
+        Ui.Run(Sub()
+                   Dim main = Ui.Forms.frmMDIMain
+                   Assert.True(main.Visible)
+                   Assert.Equal("QUABEVEL's HART Control Center", main.Text)
+                   Assert.Equal("&Sensor Signal", main.mnuViewSensor.Text)
+                   Assert.Equal("Sensor Signal", main.tlbViewSensor.ToolTipText)
+                   Assert.NotNull(Ui.Forms.m_frmSplash)
+                   Assert.False(Ui.Forms.m_frmSplash.Visible)
+                   Assert.Contains("Version 1.0.0", Ui.Forms.m_frmSplash.lblProduct.Text)
+                   Assert.True(Ui.Forms.frmVelviRel.Visible)
+                   Assert.Same(main, Ui.Forms.frmVelviRel.MdiParent)
+                   Assert.Equal("QUABEVEL's HART Communicator", Ui.Forms.frmVelviRel.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileNewOpensNumberedWindowsThatWindowMenuArrangesAndCloses()
+        Ui.Run(Sub()
+                   Dim main = Ui.Forms.frmMDIMain
+                   main.mnuFileNew.PerformClick()
+                   main.mnuFileNew.PerformClick()
+                   Dim titles = main.MdiChildren.Select(Function(f) f.Text).Where(Function(t) t.StartsWith("Fenster ")).ToList()
+                   Assert.Equal(2, titles.Count)
+                   Assert.Equal(CInt(titles(0).Substring(8)) + 1, CInt(titles(1).Substring(8)))
+                   main.mnuWindowCascade.PerformClick()
+                   main.mnuWindowTileVertical.PerformClick()
+                   main.mnuWindowTileHorizontal.PerformClick()
+                   Ui.Pump(200)
+                   Assert.Empty(Ui.Shown)
+                   main.mnuWindowCloseAll.PerformClick()
+                   Ui.Pump(200)
+                   Assert.DoesNotContain(main.MdiChildren, Function(f) f.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileOpenAndSaveAsShowTheirDialogs()
+        Ui.Run(Sub()
+                   Dim titles As New List(Of String)
+                   For Each item In {Ui.Forms.frmMDIMain.mnuFileOpen, Ui.Forms.frmMDIMain.mnuFileSaveAs}
+                       Ui.DialogActions.Enqueue(Sub(f)
+                                                    titles.Add(f.Text)
+                                                    f.DialogResult = DialogResult.Cancel
+                                                End Sub)
+                       item.PerformClick()
+                   Next
+                   Assert.Equal(2, titles.Count)
+                   Assert.Empty(Ui.Shown)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpContentF1AndInfo()
+        Ui.Run(Sub()
+                   Ui.Forms.frmMDIMain.mnuHelpContent.PerformClick()
+                   Assert.True(Ui.Forms.frmHelp.Visible)
+                   Assert.True(Ui.Forms.frmHelp.rtbHelp.ReadOnly)
+                   Assert.Contains("Transmitter Setup", Ui.Forms.frmHelp.rtbHelp.Text)
+                   Ui.Forms.frmHelp.Hide()
+                   ' F1 on a form raises its HelpRequested
+                   Dim onHelp = GetType(Control).GetMethod("OnHelpRequested", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   onHelp.Invoke(Ui.Forms.frmVelviRel, {New HelpEventArgs(Drawing.Point.Empty)})
+                   Assert.True(Ui.Forms.frmHelp.Visible)
+                   Ui.Forms.frmHelp.Hide()
+                   Ui.Forms.frmMDIMain.mnuHelpInfo.PerformClick()
+                   Assert.Equal("VelviRel Info: QUABEVEL" & vbCrLf & "Product: VelviRel HART Communicator" & vbCrLf & "Version: 1.0.0", Ui.ShownText())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoginRefusesWrongPasswordAndCancelOpensNothing()
+        Ui.Run(Sub()
+                   Ui.DialogActions.Enqueue(Sub(f)
+                                                Dim login = DirectCast(f, Global.VelviRel.frmLogin)
+                                                login.txtPassword.Text = "guess"
+                                                login.cmdOK.PerformClick()
+                                                Assert.True(login.Visible)
+                                                login.cmdCancel.PerformClick()
+                                            End Sub)
+                   Ui.Forms.frmMDIMain.mnuViewTransmitterRAM.PerformClick()
+                   Assert.Equal("VelviRel Error: Invalid password.", Ui.ShownText())
+                   Assert.False(Ui.Forms.frmLogin.LoginSucceeded)
+                   Assert.True(Ui.Forms.m_frmRHE12Adresses Is Nothing OrElse Not Ui.Forms.m_frmRHE12Adresses.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ErrorsAreReportedWithNumberProcedureLineAndForm()
+        Ui.Run(Sub()
+                   Global.VelviRel.mError.GlobalErrorHandler(32005, New InvalidOperationException("no modem"), "cmdStart_Click", 258, Ui.Forms.frmVelviRel)
+                   Assert.Equal("VelviRel Error: Error 32005: no modem" & vbCrLf & "Procedure: cmdStart_Click" & vbCrLf & "Line: 258" & vbCrLf & "Form: frmVelviRel", Ui.ShownText())
+                   ' an exception nobody catches on the UI thread ends up there too
+                   Ui.Shown.Clear()
+                   Dim painted As Boolean = False
+                   Using window As New Form()
+                       AddHandler window.Paint, Sub()
+                                                    If painted Then Return
+                                                    painted = True
+                                                    Throw New InvalidOperationException("unhandled")
+                                                End Sub
+                       window.Show()
+                       window.Invalidate()
+                       Ui.PumpUntil(Function() Ui.Shown.Count > 0)
+                   End Using
+                   Assert.StartsWith("VelviRel Error: Error 32005: unhandled", Ui.ShownText())
+               End Sub)
+    End Sub
+
+End Class
