@@ -73,6 +73,8 @@ Partial Friend Class frmVelviRel
                                 ' events can re-enter this handler before the loop ends.
                                 Application.DoEvents()
                             Loop
+                            ' The device now answers at 0, so the communicator follows it there.
+                            If HART.cComResult = 1 Then HART.cPollAddress = 0
                         End If
                     End If
                 End If

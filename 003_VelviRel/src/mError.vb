@@ -23,7 +23,29 @@ Module mError
     Public Sub InitGlobalErrorHandler()
         RemoveHandler Application.ThreadException, AddressOf UnhandledThreadException
         AddHandler Application.ThreadException, AddressOf UnhandledThreadException
+        Application.RemoveMessageFilter(ClosedWindowMessages)
+        Application.AddMessageFilter(ClosedWindowMessages)
     End Sub
+
+    Private ReadOnly ClosedWindowMessages As New ClosedWindowMessageFilter
+
+    ''' <summary>
+    ''' Mono can go on sending paint messages to a form that was closed (disposed) a moment before, and the
+    ''' disposed form fails on each of them. The default window procedure takes such a message instead, which
+    ''' ends it.
+    ''' </summary>
+    Private Class ClosedWindowMessageFilter
+        Implements IMessageFilter
+
+        Private ReadOnly DefaultProcedure As New NativeWindow
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Dim target As Control = Control.FromHandle(m.HWnd)
+            If target Is Nothing OrElse Not target.IsDisposed Then Return False
+            DefaultProcedure.DefWndProc(m)
+            Return True
+        End Function
+    End Class
 
     Private Sub UnhandledThreadException(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
         GlobalErrorHandler(32005, e.Exception, e.Exception.TargetSite?.Name, 0, Nothing)

@@ -25,6 +25,7 @@ static int find_entry(const char *section, const char *key, const char *file, ch
     char path[4096], line[4096], *p, *eq;
     FILE *f;
     int in_section = 0, found = 0;
+    size_t len;
 
     /* The program names its files Windows-style ("<dir>\English.ini"). */
     snprintf(path, sizeof path, "%s", file);
@@ -42,7 +43,14 @@ static int find_entry(const char *section, const char *key, const char *file, ch
         } else if (in_section && (eq = strchr(p, '=')) != NULL) {
             *eq = '\0';
             if (strcasecmp(trim(p), key) == 0) {
-                snprintf(value, size, "%s", trim(eq + 1));
+                p = trim(eq + 1);
+                len = strlen(p);
+                /* A value in double quotes keeps its blanks; the quotes go. */
+                if (len >= 2 && p[0] == '"' && p[len - 1] == '"') {
+                    p[len - 1] = '\0';
+                    p++;
+                }
+                snprintf(value, size, "%s", p);
                 found = 1;
             }
         }
