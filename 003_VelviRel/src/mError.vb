@@ -18,31 +18,46 @@ Module mError
         MsgBox(str_Text, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, cst_VELVIREL_ERROR)
     End Sub
 
-'Send the unhandled exceptions of the UI thread to GlobalErrorHandler
+'Send the unhandled exceptions of the UI thread to GlobalErrorHandler; the message filter keeps Mono's
+'window messages from raising errors and gives F1 its help request
 
     Public Sub InitGlobalErrorHandler()
         RemoveHandler Application.ThreadException, AddressOf UnhandledThreadException
         AddHandler Application.ThreadException, AddressOf UnhandledThreadException
-        Application.RemoveMessageFilter(ClosedWindowMessages)
-        Application.AddMessageFilter(ClosedWindowMessages)
+        Application.RemoveMessageFilter(MonoMessages)
+        Application.AddMessageFilter(MonoMessages)
     End Sub
 
-    Private ReadOnly ClosedWindowMessages As New ClosedWindowMessageFilter
+    Private ReadOnly MonoMessages As New MonoMessageFilter
 
     ''' <summary>
-    ''' Mono can go on sending paint messages to a form that was closed (disposed) a moment before, and the
-    ''' disposed form fails on each of them. The default window procedure takes such a message instead, which
-    ''' ends it.
+    ''' Two window messages that Mono handles unlike Windows. Mono can go on sending paint messages to a form
+    ''' that was closed (disposed) a moment before, and the disposed form fails on each of them: the default
+    ''' window procedure takes such a message instead, which ends it. And F1 raises no help request under Mono:
+    ''' it is raised here on the focused control and its parents up to the form, as Windows' WM_HELP does.
     ''' </summary>
-    Private Class ClosedWindowMessageFilter
+    Private Class MonoMessageFilter
         Implements IMessageFilter
 
+        Private Const WM_KEYDOWN As Integer = &H100
         Private ReadOnly DefaultProcedure As New NativeWindow
+        Private ReadOnly RaiseHelpRequested As Reflection.MethodInfo =
+            GetType(Control).GetMethod("OnHelpRequested", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
             Dim target As Control = Control.FromHandle(m.HWnd)
-            If target Is Nothing OrElse Not target.IsDisposed Then Return False
-            DefaultProcedure.DefWndProc(m)
+            If target Is Nothing Then Return False
+            If target.IsDisposed Then
+                DefaultProcedure.DefWndProc(m)
+                Return True
+            End If
+            If m.Msg <> WM_KEYDOWN OrElse CInt(m.WParam) <> Keys.F1 OrElse Type.GetType("Mono.Runtime") Is Nothing Then Return False
+            Dim help As New HelpEventArgs(Control.MousePosition)
+            Do
+                RaiseHelpRequested.Invoke(target, New Object() {help})
+                If TypeOf target Is Form Then Exit Do
+                target = target.Parent
+            Loop Until target Is Nothing OrElse help.Handled
             Return True
         End Function
     End Class

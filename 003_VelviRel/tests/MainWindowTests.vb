@@ -64,9 +64,9 @@ Public Class MainWindowTests
                    Assert.True(Ui.Forms.frmHelp.rtbHelp.ReadOnly)
                    Assert.Contains("Transmitter Setup", Ui.Forms.frmHelp.rtbHelp.Text)
                    Ui.Forms.frmHelp.Hide()
-                   ' F1 on a form raises its HelpRequested
-                   Dim onHelp = GetType(Control).GetMethod("OnHelpRequested", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                   onHelp.Invoke(Ui.Forms.frmVelviRel, {New HelpEventArgs(Drawing.Point.Empty)})
+                   ' F1 on a button of the communicator, as the program's message filter receives it
+                   Dim filter = CType(GetType(Global.VelviRel.mError).GetField("MonoMessages", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), IMessageFilter)
+                   Assert.True(filter.PreFilterMessage(Message.Create(Ui.Forms.frmVelviRel.cmdStart.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero)))
                    Assert.True(Ui.Forms.frmHelp.Visible)
                    Ui.Forms.frmHelp.Hide()
                    Ui.Forms.frmMDIMain.mnuHelpInfo.PerformClick()
