@@ -177,7 +177,7 @@ Partial Friend Class frmRHE12Setup
 		
 		' The first number is 16 bits, with register 198 as the high byte and 197 as the low byte.
 		' For example, 1 and 44 give 300. Register 122 follows after the ":".
-		txtRuntime.Text = StrRight("      " & CStr(g_Register_bank_1(198) * 256 + g_Register_bank_1(197)) & ":" & StrRight(CStr(g_Register_bank_0(122)), 2), 8)
+		txtRuntime.Text = StrRight("      " & CStr(g_Register_bank_1(198) * 256 + g_Register_bank_1(197)) & ":" & StrRight("0" & CStr(g_Register_bank_0(122)), 2), 8)
 		CalculateAnalogSpan()
 		m_bDownloadInProgress = False
 		
@@ -405,6 +405,8 @@ ErrHandler:
         Dim i As Byte
 
         On Error GoTo ErrHandler
+        ' Mono raises Load a second time when MdiParent is set below; that inner pass is skipped.
+        If IsMdiChild Then Exit Sub
         m_bFormLoaded = False
         ReadLanguageFile(Me)
         MdiParent = frmMDIMain

@@ -229,6 +229,8 @@ Partial Friend Class frmVelviRel
         Dim str_comindex As String = ""
 
 540:    Try
+            ' Mono raises Load a second time when MdiParent is set below; that inner pass is skipped.
+            If Me.IsMdiChild Then Exit Sub
 
 543:        m_bFormLoaded = False
 544:        m_bFoundPollingAddress = False

@@ -62,6 +62,7 @@ Public Class CommunicatorTests
                    c.txtMonth.Text = "12"
                    c.txtYear.Text = "26"
                    c.cmdWriteTDD.PerformClick()
+                   Ui.Pump(100)
                    c.txtMessage.Text = "CHECKED BY SERVICE"
                    c.cmdWriteMessage.PerformClick()
                    For Each box In {c.txtDescriptor, c.txtDay, c.txtMonth, c.txtYear}

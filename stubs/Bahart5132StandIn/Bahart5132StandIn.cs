@@ -1,14 +1,15 @@
 // Stand-in for the BAHART5132 ActiveX HART control, its HART modem and an RHE 12/14 mass-flow transmitter,
 // none of which can be had here. AxBahart5132 creates it through CreateObject("BAHART5132Lib.Bahart5132")
 // where no ActiveX control can be hosted (Mono). It only plays the other side: the transmitter's state lives
-// in memory and every answer is computed from it. A transaction (cAction or cDoCommand) finishes inside the
-// setter and fires Result. The transmitter answers at its own polling address only: 0, or the value of the
+// in memory and every answer is computed from it. A transaction (cAction or cDoCommand) ends with cBusy back at 0
+// and the Result event. The transmitter answers at its own polling address only: 0, or the value of the
 // environment variable VELVIREL_DEVICE_POLL_ADDRESS.
 namespace VelviRelStubs
 {
     using System;
     using System.Runtime.InteropServices;
     using System.Text;
+    using System.Threading;
     using BAHART5132Lib;
 
     [ProgId("BAHART5132Lib.Bahart5132")]
@@ -81,8 +82,13 @@ namespace VelviRelStubs
             }
         }
 
+        // The answer is computed when the request is made; like the real control, the transaction ends later, from
+        // the message loop that the caller pumps while cBusy is set. A new request ends the pending one first.
+        Action pending;
+
         void Transact(short act, short cmd)
         {
+            Finish();
             cBusy = 1;
             Update();
             short status = Status();
@@ -90,10 +96,24 @@ namespace VelviRelStubs
             cResponse1 = 0;
             cResponse2 = status;
             if (answered && cmd != 255) coldStart = false;
-            cComResult = (short)(answered ? 1 : 2);
-            cBusy = 0;
-            short a = act, c = cmd, r = cComResult;
-            if (Result != null) Result(ref a, ref c, ref r);
+            short result = (short)(answered ? 1 : 2);
+            pending = () =>
+            {
+                cComResult = result;
+                cBusy = 0;
+                short a = act, c = cmd, r = result;
+                if (Result != null) Result(ref a, ref c, ref r);
+            };
+            SynchronizationContext loop = SynchronizationContext.Current;
+            if (loop != null) loop.Post(_ => Finish(), null);
+            else Finish();
+        }
+
+        void Finish()
+        {
+            Action done = pending;
+            pending = null;
+            if (done != null) done();
         }
 
         bool DoAction(short act)
