@@ -15,7 +15,6 @@ Module mError
         If ex_Error IsNot Nothing Then str_Text = str_Text & ex_Error.Message
         str_Text = str_Text & vbCrLf & "Procedure: " & str_Procedure & vbCrLf & "Line: " & l_Line
         If frm_Form IsNot Nothing Then str_Text = str_Text & vbCrLf & "Form: " & frm_Form.Name
-        Console.Error.WriteLine(ex_Error)
         MsgBox(str_Text, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, cst_VELVIREL_ERROR)
     End Sub
 
