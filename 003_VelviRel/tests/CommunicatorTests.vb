@@ -48,6 +48,10 @@ Public Class CommunicatorTests
                    Assert.Equal("stopped !", c.lblState.Text)
                    Assert.Equal("Status: stopped !", Ui.Forms.frmMDIMain.staStatus0.Text)
                    Assert.False(c.Timer1.Enabled)
+                   ' Exit only hides the communicator
+                   c.cmdExit.PerformClick()
+                   Assert.False(c.Visible)
+                   Assert.False(c.IsDisposed)
                    Assert.Empty(Ui.Shown)
                End Sub)
     End Sub
