@@ -1,5 +1,5 @@
 Friend Class frmGraph
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
     '---------------------------------------------------------------------------------------------
     ' Class/Form :  frmGraph
     '

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmHelp
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()

@@ -5,7 +5,7 @@ Imports VB = Microsoft.VisualBasic
 ''' either as a hex dump or as a listing by firmware variable name.
 ''' </summary>
 Friend Class frmRHE12Adresses
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
     ''' <summary>
     ''' True once ReadRAM has run to its end and filled g_Register_bank_0 and g_Register_bank_1.

@@ -1,5 +1,5 @@
 Partial Class frmRHE12Setup
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 #Region "Windows Form Designer generated code "
     Friend WithEvents grbRange As System.Windows.Forms.GroupBox
     Public WithEvents cmbCutoff As System.Windows.Forms.ComboBox

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Partial Friend Class frmRHE12Setup
-	Inherits System.Windows.Forms.Form
+	Inherits MdiChildForm
 	
 	Public WithEvents cmdExit As System.Windows.Forms.Button
 	

@@ -1,5 +1,5 @@
 Partial Friend Class frmRHE12Setup
-	Inherits System.Windows.Forms.Form
+	Inherits MdiChildForm
 
 	''' <summary>
 	''' Reads the sensor serial number into txtSensSerNum after stopping the command cycle and auto

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Partial Friend Class frmRHE12Setup
-	Inherits System.Windows.Forms.Form
+	Inherits MdiChildForm
 	
 	
 	Private Sub cmdSetupDownload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupDownload.Click
@@ -405,8 +405,6 @@ ErrHandler:
         Dim i As Byte
 
         On Error GoTo ErrHandler
-        ' Mono raises Load a second time when MdiParent is set below; that inner pass is skipped.
-        If IsMdiChild Then Exit Sub
         m_bFormLoaded = False
         ReadLanguageFile(Me)
         MdiParent = frmMDIMain

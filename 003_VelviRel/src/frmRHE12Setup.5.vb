@@ -1,5 +1,5 @@
 Partial Friend Class frmRHE12Setup
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
     Private Sub SendCommand(ByVal Cmd As String)
 2259:

@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.ComponentModel
 
 Partial Class frmRHE12Setup
-	Inherits System.Windows.Forms.Form
+	Inherits MdiChildForm
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()

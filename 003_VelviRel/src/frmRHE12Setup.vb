@@ -3,7 +3,7 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Friend Class frmRHE12Setup
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
 #Region "Windows Form Designer generated code "
 	''' <summary>

@@ -1,5 +1,5 @@
 Partial Class frmVelviRel
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
     Friend WithEvents grbCommunication As System.Windows.Forms.GroupBox
     Public WithEvents lblState As System.Windows.Forms.Label

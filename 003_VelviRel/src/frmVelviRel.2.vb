@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class frmVelviRel
-	Inherits System.Windows.Forms.Form
+	Inherits MdiChildForm
 
     Private Sub cmbComPort_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbComPort.SelectedIndexChanged
 
@@ -229,8 +229,6 @@ Partial Friend Class frmVelviRel
         Dim str_comindex As String = ""
 
 540:    Try
-            ' Mono raises Load a second time when MdiParent is set below; that inner pass is skipped.
-            If Me.IsMdiChild Then Exit Sub
 
 543:        m_bFormLoaded = False
 544:        m_bFoundPollingAddress = False

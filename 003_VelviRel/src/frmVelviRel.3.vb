@@ -7,7 +7,7 @@ Imports VelviRel.mError
 #End Region
 
 Partial Friend Class frmVelviRel
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 	
     ' /************************************************************************/
     ' /* Module:                         frmVelviRel.frm                       */

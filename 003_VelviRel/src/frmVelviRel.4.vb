@@ -1,5 +1,5 @@
 Partial Friend Class frmVelviRel
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
 #Region "Application Specific Code"
     ''' <summary>

@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.IO.Ports
 
 Partial Friend Class frmVelviRel
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
 
     ''' <summary>
     ''' Fills m_lComPortsPC with the PC's serial port names in numeric order. Each number is padded

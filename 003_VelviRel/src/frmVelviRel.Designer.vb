@@ -1,5 +1,5 @@
 Partial Friend Class frmVelviRel
-	Inherits System.Windows.Forms.Form
+	Inherits MdiChildForm
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container()

@@ -3,7 +3,7 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Friend Class frmVelviRel
-    Inherits System.Windows.Forms.Form
+    Inherits MdiChildForm
     ' Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 

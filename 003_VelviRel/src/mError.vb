@@ -18,8 +18,8 @@ Module mError
         MsgBox(str_Text, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, cst_VELVIREL_ERROR)
     End Sub
 
-'Send the unhandled exceptions of the UI thread to GlobalErrorHandler; the message filter keeps Mono's
-'window messages from raising errors and gives F1 its help request
+'Send the unhandled exceptions of the UI thread to GlobalErrorHandler; the message filter gives F1 its help
+'request under Mono
 
     Public Sub InitGlobalErrorHandler()
         RemoveHandler Application.ThreadException, AddressOf UnhandledThreadException
@@ -31,26 +31,19 @@ Module mError
     Private ReadOnly MonoMessages As New MonoMessageFilter
 
     ''' <summary>
-    ''' Two window messages that Mono handles unlike Windows. Mono can go on sending paint messages to a form
-    ''' that was closed (disposed) a moment before, and the disposed form fails on each of them: the default
-    ''' window procedure takes such a message instead, which ends it. And F1 raises no help request under Mono:
-    ''' it is raised here on the focused control and its parents up to the form, as Windows' WM_HELP does.
+    ''' F1 raises no help request under Mono: it is raised here on the focused control and its parents up to the
+    ''' form, as Windows' WM_HELP does.
     ''' </summary>
     Private Class MonoMessageFilter
         Implements IMessageFilter
 
         Private Const WM_KEYDOWN As Integer = &H100
-        Private ReadOnly DefaultProcedure As New NativeWindow
         Private ReadOnly RaiseHelpRequested As Reflection.MethodInfo =
             GetType(Control).GetMethod("OnHelpRequested", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
             Dim target As Control = Control.FromHandle(m.HWnd)
             If target Is Nothing Then Return False
-            If target.IsDisposed Then
-                DefaultProcedure.DefWndProc(m)
-                Return True
-            End If
             If m.Msg <> WM_KEYDOWN OrElse CInt(m.WParam) <> Keys.F1 OrElse Type.GetType("Mono.Runtime") Is Nothing Then Return False
             Dim help As New HelpEventArgs(Control.MousePosition)
             Do

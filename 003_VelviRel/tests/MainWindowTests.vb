@@ -41,6 +41,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AFormThatMakesItselfAnMdiChildInItsLoadGetsOneWindowAndOneLoad()
+        Ui.Run(Sub()
+                   Ui.Forms.frmGraph.Dispose()
+                   Dim graph = Ui.Forms.frmGraph
+                   Dim windows As Integer = 0, loads As Integer = 0
+                   AddHandler graph.HandleCreated, Sub() windows += 1
+                   AddHandler graph.Load, Sub() loads += 1
+                   Ui.Forms.frmMDIMain.mnuViewSensor.PerformClick()
+                   Ui.Pump(300)
+                   Assert.Same(Ui.Forms.frmMDIMain, graph.MdiParent)
+                   Assert.Equal(1, windows)
+                   Assert.Equal(1, loads)
+                   graph.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FileOpenAndSaveAsShowTheirDialogs()
         Ui.Run(Sub()
                    Dim titles As New List(Of String)
