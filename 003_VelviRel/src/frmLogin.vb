@@ -16,6 +16,13 @@ Friend Class frmLogin
         End Try
     End Sub
 
+    ' Each time the dialog opens, the password goes into the password box, not into the last focused button.
+    Private Sub frmLogin_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
+        ActiveControl = txtPassword
+        txtPassword.SelectAll()
+    End Sub
+
     Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Try
             If txtPassword.Text = cst_SERVICE_PASSWORD Then

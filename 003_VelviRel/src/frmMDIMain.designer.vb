@@ -92,6 +92,7 @@ Partial Class frmMDIMain
         Me.mnuFileNew.Size = New System.Drawing.Size(154, 22)
         Me.mnuFileNew.Tag = "mnuFileNew"
         Me.mnuFileNew.Text = "&New"
+        Me.mnuFileNew.Visible = False
         '
         'mnuFileOpen
         '
@@ -102,6 +103,7 @@ Partial Class frmMDIMain
         Me.mnuFileOpen.Size = New System.Drawing.Size(154, 22)
         Me.mnuFileOpen.Tag = "mnuFileOpen"
         Me.mnuFileOpen.Text = "&Open"
+        Me.mnuFileOpen.Visible = False
         '
         'sepSave
         '
@@ -127,6 +129,7 @@ Partial Class frmMDIMain
         Me.mnuFileSaveAs.Size = New System.Drawing.Size(154, 22)
         Me.mnuFileSaveAs.Tag = "mnuFileSaveAs"
         Me.mnuFileSaveAs.Text = "Save &As"
+        Me.mnuFileSaveAs.Visible = False
         '
         'sepExit
         '

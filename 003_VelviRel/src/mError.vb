@@ -31,8 +31,9 @@ Module mError
     Private ReadOnly MonoMessages As New MonoMessageFilter
 
     ''' <summary>
-    ''' F1 raises no help request under Mono: it is raised here on the focused control and its parents up to the
-    ''' form, as Windows' WM_HELP does.
+    ''' F1 raises no help request under Mono. Here plain F1 raises it on the focused control and goes on to the
+    ''' parents, up to the MDI main window for an MDI child, until a control has a handler for it, as Windows'
+    ''' WM_HELP does. Ctrl+F1 is left to its menu shortcut.
     ''' </summary>
     Private Class MonoMessageFilter
         Implements IMessageFilter
@@ -40,15 +41,19 @@ Module mError
         Private Const WM_KEYDOWN As Integer = &H100
         Private ReadOnly RaiseHelpRequested As Reflection.MethodInfo =
             GetType(Control).GetMethod("OnHelpRequested", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Private ReadOnly EventsOf As Reflection.PropertyInfo =
+            GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Private ReadOnly HelpRequestedKey As Reflection.FieldInfo =
+            GetType(Control).GetField("HelpRequestedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
 
         Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.Msg <> WM_KEYDOWN OrElse CInt(m.WParam) <> Keys.F1 OrElse Control.ModifierKeys <> Keys.None Then Return False
             Dim target As Control = Control.FromHandle(m.HWnd)
-            If target Is Nothing Then Return False
-            If m.Msg <> WM_KEYDOWN OrElse CInt(m.WParam) <> Keys.F1 OrElse Type.GetType("Mono.Runtime") Is Nothing Then Return False
+            If target Is Nothing OrElse Type.GetType("Mono.Runtime") Is Nothing Then Return False
             Dim help As New HelpEventArgs(Control.MousePosition)
             Do
                 RaiseHelpRequested.Invoke(target, New Object() {help})
-                If TypeOf target Is Form Then Exit Do
+                If CType(EventsOf.GetValue(target), System.ComponentModel.EventHandlerList)(HelpRequestedKey.GetValue(Nothing)) IsNot Nothing Then Exit Do
                 target = target.Parent
             Loop Until target Is Nothing OrElse help.Handled
             Return True

@@ -3,6 +3,13 @@
 ''' </summary>
 Public Class MainWindowTests
 
+    ' A shortcut key as the main window processes it
+    Private Shared Sub Press(ByVal keys As Keys)
+        Dim main = Ui.Forms.frmMDIMain
+        Dim key = Message.Create(main.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero)
+        GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, New Object() {key, keys})
+    End Sub
+
     <Fact>
     Public Sub StartShowsSplashThenMainWindowAndCommunicatorWithTextsFromEnglishIni()
         Ui.Run(Sub()
@@ -24,8 +31,8 @@ Public Class MainWindowTests
     Public Sub FileNewOpensNumberedWindowsThatWindowMenuArrangesAndCloses()
         Ui.Run(Sub()
                    Dim main = Ui.Forms.frmMDIMain
-                   main.mnuFileNew.PerformClick()
-                   main.mnuFileNew.PerformClick()
+                   Press(Keys.Control Or Keys.N)
+                   Press(Keys.Control Or Keys.N)
                    Dim titles = main.MdiChildren.Select(Function(f) f.Text).Where(Function(t) t.StartsWith("Fenster ")).ToList()
                    Assert.Equal(2, titles.Count)
                    Assert.Equal(CInt(titles(0).Substring(8)) + 1, CInt(titles(1).Substring(8)))
@@ -58,17 +65,15 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub FileOpenAndSaveAsShowTheirDialogs()
+    Public Sub FileOpenShowsItsDialog()
         Ui.Run(Sub()
-                   Dim titles As New List(Of String)
-                   For Each item In {Ui.Forms.frmMDIMain.mnuFileOpen, Ui.Forms.frmMDIMain.mnuFileSaveAs}
-                       Ui.DialogActions.Enqueue(Sub(f)
-                                                    titles.Add(f.Text)
-                                                    f.DialogResult = DialogResult.Cancel
-                                                End Sub)
-                       item.PerformClick()
-                   Next
-                   Assert.Equal(2, titles.Count)
+                   Dim title As String = Nothing
+                   Ui.DialogActions.Enqueue(Sub(f)
+                                                title = f.Text
+                                                f.DialogResult = DialogResult.Cancel
+                                            End Sub)
+                   Press(Keys.Control Or Keys.O)
+                   Assert.NotNull(title)
                    Assert.Empty(Ui.Shown)
                End Sub)
     End Sub
@@ -86,6 +91,14 @@ Public Class MainWindowTests
                    Assert.True(filter.PreFilterMessage(Message.Create(Ui.Forms.frmVelviRel.cmdStart.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero)))
                    Assert.True(Ui.Forms.frmHelp.Visible)
                    Ui.Forms.frmHelp.Hide()
+                   ' a window without a handler of its own: the MDI main window shows the help
+                   Press(Keys.Control Or Keys.N)
+                   Dim window = Ui.Forms.frmMDIMain.ActiveMdiChild
+                   Assert.StartsWith("Fenster ", window.Text)
+                   Assert.True(filter.PreFilterMessage(Message.Create(window.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero)))
+                   Assert.True(Ui.Forms.frmHelp.Visible)
+                   Ui.Forms.frmHelp.Hide()
+                   window.Close()
                    Ui.Forms.frmMDIMain.mnuHelpInfo.PerformClick()
                    Assert.Equal("VelviRel Info: QUABEVEL" & vbCrLf & "Product: VelviRel HART Communicator" & vbCrLf & "Version: 1.0.0", Ui.ShownText())
                End Sub)
@@ -99,10 +112,19 @@ Public Class MainWindowTests
                                                 login.txtPassword.Text = "guess"
                                                 login.cmdOK.PerformClick()
                                                 Assert.True(login.Visible)
+                                                login.cmdCancel.Focus()
                                                 login.cmdCancel.PerformClick()
                                             End Sub)
                    Ui.Forms.frmMDIMain.mnuViewTransmitterRAM.PerformClick()
                    Assert.Equal("VelviRel Error: Invalid password.", Ui.ShownText())
+                   ' opened again, it takes the password in its password box
+                   Dim focused As Control = Nothing
+                   Ui.DialogActions.Enqueue(Sub(f)
+                                                focused = f.ActiveControl
+                                                DirectCast(f, Global.VelviRel.frmLogin).cmdCancel.PerformClick()
+                                            End Sub)
+                   Ui.Forms.frmMDIMain.mnuViewTransmitterRAM.PerformClick()
+                   Assert.Same(Ui.Forms.frmLogin.txtPassword, focused)
                    Assert.False(Ui.Forms.frmLogin.LoginSucceeded)
                    Assert.True(Ui.Forms.m_frmRHE12Adresses Is Nothing OrElse Not Ui.Forms.m_frmRHE12Adresses.Visible)
                End Sub)
