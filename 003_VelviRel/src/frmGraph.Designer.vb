@@ -275,6 +275,7 @@
         Me.Controls.Add(Me.lblTimeLeft)
         Me.Controls.Add(Me.lblCurrent)
         Me.Controls.Add(Me.lblValue)
+        Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = New System.Drawing.Point(4, 30)
         Me.MaximizeBox = False

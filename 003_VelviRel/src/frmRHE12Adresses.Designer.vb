@@ -140,6 +140,7 @@ Partial Friend Class frmRHE12Adresses
         Me.Controls.Add(Me.cmdReadRAM)
         Me.Controls.Add(Me.cmdExit)
         Me.Controls.Add(Me.lblRegisterVariables)
+        Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = New System.Drawing.Point(4, 30)
         Me.MaximizeBox = False

@@ -1111,6 +1111,7 @@ Partial Class frmRHE12Setup
         Me.Controls.Add(Me.grbSensor)
         Me.Controls.Add(Me.grbDamping)
         Me.Controls.Add(Me.grbRange)
+        Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.ForeColor = System.Drawing.Color.Black
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = New System.Drawing.Point(4, 23)

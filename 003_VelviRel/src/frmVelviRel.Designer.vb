@@ -1594,6 +1594,7 @@ Partial Friend Class frmVelviRel
 		Me.Controls.Add(Me.grbCommunication)
 		Me.Controls.Add(Me.picVelvirel)
 		Me.Controls.Add(Me.HART)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
 		Me.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(64, Byte))
 		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 		Me.Location = New System.Drawing.Point(157, 153)

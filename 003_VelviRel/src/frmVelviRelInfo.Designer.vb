@@ -67,7 +67,8 @@ Partial Class frmVelviRelInfo
 	Me.ClientSize = New System.Drawing.Size(236, 83)
 	Me.Controls.Add(prgProgress)
 	Me.Controls.Add(lblVelviRelInfo)
-	Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+	Me.Cursor = System.Windows.Forms.Cursors.Default
+	Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
 	Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 	Me.Location = New System.Drawing.Point(3, 21)
 	Me.MaximizeBox = False
