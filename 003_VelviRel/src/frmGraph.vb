@@ -248,6 +248,7 @@ Friend Class frmGraph
 461:		picHeight = picDraw.Height
 
 			Dim penGraph As Pen = New Pen(lineColor)
+			Dim fontLabel As Font = New Font("Arial", 8)
 			'set pen width
 466:		penGraph.Width = lineWidth
 			'set pen line join type
@@ -272,14 +273,14 @@ Friend Class frmGraph
 			'insert labels:
 487:		x1 = 0
 488:		Y1 = 0
-489:		grGraph.DrawString("[mA]", New Font("Arial", 8), Brushes.Black, x1, Y1)
+489:		grGraph.DrawString("[mA]", fontLabel, Brushes.Black, x1, Y1)
 
 492:		x1 = x2
 493:		Y1 = Y2
 494:		If optMinutes.Checked Then
-495:			grGraph.DrawString("[min]", New Font("Arial", 8), Brushes.Black, x1, Y1)
+495:			grGraph.DrawString("[min]", fontLabel, Brushes.Black, x1, Y1)
 496:		Else
-497:			grGraph.DrawString("[s]", New Font("Arial", 8), Brushes.Black, x1, Y1)
+497:			grGraph.DrawString("[s]", fontLabel, Brushes.Black, x1, Y1)
 498:		End If
 
 			'draw the scale Y axis + Read
@@ -292,7 +293,7 @@ Friend Class frmGraph
 507:			x1 = 10
 508:			Y1 = Y1 - 6
 				'write actual value
-509:			grGraph.DrawString((20 - (i * 2)).ToString, New Font("Arial", 8), Brushes.Black, x1, Y1)
+509:			grGraph.DrawString((20 - (i * 2)).ToString, fontLabel, Brushes.Black, x1, Y1)
 510:		Next i
 			'draw the scale X axis + Black
 511:		For i = 1 To 9
@@ -304,11 +305,12 @@ Friend Class frmGraph
 518:			x1 = x1 - 8
 519:			Y1 = Y2 + 2
 				'write actual time
-520:			grGraph.DrawString((i * 10).ToString, New Font("Arial", 8), Brushes.Black, x1, Y1)
+520:			grGraph.DrawString((i * 10).ToString, fontLabel, Brushes.Black, x1, Y1)
 
 522:		Next i
 
 525:		penGraph.Dispose()
+			fontLabel.Dispose()
 
 532:	Catch ex As Exception
 535:		Call GlobalErrorHandler(Err.Number, ex, System.Reflection.MethodBase.GetCurrentMethod().Name, Erl, Me)
@@ -351,6 +353,7 @@ Friend Class frmGraph
 
 			'delete old pictures and create a new buffer for the graph 
 622:		If Not btHidden Is Nothing Then
+				grHidden.Dispose()
 623:			btHidden.Dispose()
 624:		End If
 

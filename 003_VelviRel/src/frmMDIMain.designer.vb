@@ -222,8 +222,8 @@ Partial Class frmMDIMain
         '
         Me.mnuWindowTileVertical.Image = CType(resources.GetObject("mnuWindowTileVertical.Image"), System.Drawing.Image)
         Me.mnuWindowTileVertical.Name = "mnuWindowTileVertical"
-        Me.mnuWindowTileVertical.ShortcutKeyDisplayString = "mnuWindowTileVertical"
         Me.mnuWindowTileVertical.Size = New System.Drawing.Size(264, 22)
+        Me.mnuWindowTileVertical.Tag = "mnuWindowTileVertical"
         Me.mnuWindowTileVertical.Text = "Tile &Vertivally"
         '
         'mnuWindowTileHorizontal

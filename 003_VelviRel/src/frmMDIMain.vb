@@ -40,6 +40,7 @@ Try
 215:        If OpenFileDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
 220:            fileName = OpenFileDialog.FileName
 225:        End If
+            OpenFileDialog.Dispose()
 Catch ex As Exception
     GlobalErrorHandler(32005, ex, System.Reflection.MethodBase.GetCurrentMethod().Name, Erl, Me)
 End Try
@@ -60,6 +61,7 @@ Try
 315:        If SaveFileDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
 320:            fileName = SaveFileDialog.FileName
 325:        End If
+            SaveFileDialog.Dispose()
 Catch ex As Exception
     GlobalErrorHandler(32005, ex, System.Reflection.MethodBase.GetCurrentMethod().Name, Erl, Me)
 End Try

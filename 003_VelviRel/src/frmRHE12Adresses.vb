@@ -9,8 +9,8 @@ Friend Class frmRHE12Adresses
 
     ''' <summary>
     ''' True once ReadRAM has run to its end and filled g_Register_bank_0 and g_Register_bank_1.
-    ''' Clear display and any exception in ReadRAM set it back to False. The interpreter starts a
-    ''' new transfer only while it is False.
+    ''' Clear display, the start of a transfer and any exception in ReadRAM set it back to False. The
+    ''' interpreter starts a new transfer only while it is False.
     ''' </summary>
     Private m_bRAMLoaded As Boolean = False
 
@@ -172,6 +172,8 @@ Friend Class frmRHE12Adresses
                 Exit Function
             End If
 
+            ' A transfer that ends early leaves the g_Register arrays part new, part old.
+            m_bRAMLoaded = False
             Sleep(500)
             System.Windows.Forms.Application.DoEvents()
 
@@ -281,6 +283,11 @@ Friend Class frmRHE12Adresses
                         End If
 
                     Next i_i
+                Else
+                    ' A block without data aborts the read like an empty reply.
+                    MsgBox(GetMsgText("MSG0020"), MsgBoxStyle.OkOnly, "VelviRel Error")
+                    ReadRAM = ""
+                    Exit Function
                 End If
             Next i_Bank
 

@@ -497,6 +497,9 @@ Partial Friend Class frmRHE12Setup
                             Me.txtVar_0_Slot_3.Text = structVariable(3).ToString("0") & " (" & fTc174.ToString("0") & " °C)"
                         End If
                     End If
+                Else
+                    ' Lets the running transaction end and the check box be unchecked.
+                    System.Windows.Forms.Application.DoEvents()
                 End If
             Loop While CheckState = True
 

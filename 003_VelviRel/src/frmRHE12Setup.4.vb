@@ -84,7 +84,7 @@ Partial Friend Class frmRHE12Setup
 		Select Case g_Register_bank_0(116) ' cutoff
 			Case 0
                 ' The label for cutoff code 0 depends on the firmware revision.
-                If frmVelviRel.HART.p00SoftwRev < 7 Then
+                If frmVelviRel.HART.p00SoftwRev < 6 Then
                     cmbCutoff.Text = "0.4 % of Range"
                 Else
                     cmbCutoff.Text = "0.3 % of Range"
@@ -173,6 +173,22 @@ Partial Friend Class frmRHE12Setup
 				cmbTComp.Text = "5.5 % /100°C"
 			Case 7
 				cmbTComp.Text = "6.0 % /100°C"
+			Case 8
+				cmbTComp.Text = "-2.5 % /100°C"
+			Case 9
+				cmbTComp.Text = "-3.0 % /100°C"
+			Case 10
+				cmbTComp.Text = "-3.5 % /100°C"
+			Case 11
+				cmbTComp.Text = "-4.0 % /100°C"
+			Case 12
+				cmbTComp.Text = "-4.5 % /100°C"
+			Case 13
+				cmbTComp.Text = "-5.0 % /100°C"
+			Case 14
+				cmbTComp.Text = "-5.5 % /100°C"
+			Case 15
+				cmbTComp.Text = "-6.0 % /100°C"
 		End Select
 		
 		' The first number is 16 bits, with register 198 as the high byte and 197 as the low byte.
@@ -250,6 +266,7 @@ local_error:
                     ' reached the device.
                     If frmVelviRel.HART.cComResult = 2 Then 'time out error
                         frmVelviRelInfo.Close() ' to close the com progress
+                        m_bDownloadInProgress = False
                         Exit Sub
                     End If
                 Next Index
@@ -270,9 +287,11 @@ local_error:
                 frmVelviRel.HART.cAction = 8
                 frmVelviRelInfo.Close() ' to close the com progress
             Else
+                m_bDownloadInProgress = False
                 Exit Sub
             End If
         Else
+            m_bDownloadInProgress = False
             Exit Sub
         End If
 

@@ -275,8 +275,8 @@ Partial Friend Class frmVelviRel
 
 586:                lastindex = 0
 
-587:                For index = 0 To (m_lComPortsPC.Count - 1)
-588:                    If str_comindex = m_lComPortsPC.Item(index) Then
+587:                For index = 0 To (Me.cmbComPort.Items.Count - 1)
+588:                    If str_comindex = Me.cmbComPort.Items(index) Then
 589:                        lastindex = index
 590:                    End If
 591:                Next

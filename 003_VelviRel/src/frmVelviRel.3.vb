@@ -172,7 +172,7 @@ Partial Friend Class frmVelviRel
                     AlarmCode = "high                 "
                 Case "1"
                     AlarmCode = "low                  "
-                Case "39"
+                Case "239"
                     AlarmCode = "hold last value      "
                 Case "250"
                     AlarmCode = "not used             "

@@ -121,6 +121,8 @@ Partial Friend Class frmVelviRel
         Catch ex As Exception
 1570:       frmMDIMain.staStatus0.Text = "" 'deactivate it
 1571:       frmMDIMain.staProgess0.Value = 0 'clear the progress bar
+            m_bSearchPollingAddress = False
+            lblState.Text = ""
 
 1574:       Dim lErr As ErrObject = Err()
             mError.GlobalErrorHandler(lErr.Number, ex, System.Reflection.MethodBase.GetCurrentMethod.Name, Erl(), Me)

@@ -178,7 +178,7 @@ Public Class CommunicatorTests
                    Assert.Equal(" ", c.UnitCode("074"))
                    Dim alarmCode = GetType(Global.VelviRel.frmVelviRel).GetMethod("AlarmCode", BindingFlags.NonPublic Or BindingFlags.Instance)
                    Assert.Equal("low                  ", alarmCode.Invoke(c, {"1"}))
-                   Assert.Equal("hold last value      ", alarmCode.Invoke(c, {"39"}))
+                   Assert.Equal("hold last value      ", alarmCode.Invoke(c, {"239"}))
                    Assert.Equal("manufacturer specific", alarmCode.Invoke(c, {"00"}))
                End Sub)
     End Sub

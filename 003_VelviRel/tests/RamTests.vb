@@ -96,6 +96,26 @@ Public Class RamTests
                    Assert.Equal(4, Ui.Shown.Count)
                    Ui.HART.cPollAddress = 0
                    g_bCommunicationOK = True
+                   ' the transmitter stops answering after three blocks: no half dump, and the interpreter reads again
+                   ram.cmdReadRAM.PerformClick()
+                   ram.cmdClearDisp.PerformClick()
+                   SendSetupCommand("+R5")
+                   Dim blocks = 0
+                   Dim silence As AxBAHART5132Lib._DBahart5132Events_ResultEventHandler =
+                       Sub(sender, e)
+                           If e.iAction = BAHART5132Lib.ActionEnum.bcRHE12xn Then blocks += 1
+                           If blocks = 3 Then Ui.HART.cPollAddress = 9
+                       End Sub
+                   AddHandler Ui.HART.Result, silence
+                   Ui.Shown.Clear()
+                   ram.cmdReadRAM.PerformClick()
+                   RemoveHandler Ui.HART.Result, silence
+                   Ui.HART.cPollAddress = 0
+                   Assert.Equal("", ram.txtRAM.Text)
+                   Assert.Contains("VelviRel Error: Download aborted: the transmitter sent no data.", Ui.Shown)
+                   ram.cmdInterpreter.PerformClick()
+                   Assert.Contains("RANGE           05", ram.txtRAM.Text)
+                   SendSetupCommand("+R3")
                    Ui.Pump(200)
                    ram.cmdExit.PerformClick()
                End Sub)

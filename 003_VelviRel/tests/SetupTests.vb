@@ -85,6 +85,12 @@ Public Class SetupTests
                    Assert.Equal({"0 .. 600   kg/min", "kg/h  ", "1.0 % of Range", "32 Values", "M = 64", "4.0 % /100°C"},
                                 {s.cmbRange.Text, s.cmbUnits.Text, s.cmbCutoff.Text, s.cmbFilter.Text, s.cmbScaleM.Text, s.cmbTComp.Text})
                    Assert.Equal(4, g_Register_bank_1(&HD8))
+                   ' a negative T-comp (firmware above 11) set in the transmitter
+                   Ui.HART.p12Message = "+TB"
+                   Ui.HART.cAction = 8
+                   Ui.PumpUntil(Function() Ui.HART.cBusy = 0)
+                   s.cmdSetupDownload.PerformClick()
+                   Assert.Equal("-4.0 % /100°C", s.cmbTComp.Text)
                    Ui.Shown.Clear()
                    ' back as it was
                    Choose(s.cmbRange, before(0), DialogResult.OK, DialogResult.Yes)
@@ -274,6 +280,8 @@ Public Class SetupTests
                                                 End Sub
                        s.chkReadVariables.Checked = True
                        stopper.Start()
+                       ' the control still busy with a transaction when the read starts
+                       Ui.HART.cAction = 2
                        s.cmdReadVariables.PerformClick()
                    End Using
                    Assert.True(CInt(s.txtNumberReadings.Text) > 1)
@@ -309,6 +317,14 @@ Public Class SetupTests
                    Assert.Equal({"FT", "RHE 14", "17", "4", "7", "QUABEVEL MASSFLOWMETER"},
                                 {c.txtTagName.Text, c.txtDescriptor.Text, c.txtDay.Text, c.txtMonth.Text, c.txtYear.Text, c.txtMessage.Text})
                    c.cmdStop.PerformClick()
+                   ' a time-out stops the sequence; edits show the set buttons again
+                   Ui.HART.cPollAddress = 9
+                   Ui.Answers.Enqueue(DialogResult.OK)
+                   Ui.Answers.Enqueue(DialogResult.OK)
+                   s.cmdSetupDefault.PerformClick()
+                   Ui.HART.cPollAddress = 0
+                   s.numAnalog.Value = 50
+                   Assert.True(s.cmdSetAnalog.Visible)
                    Close(s)
                End Sub)
     End Sub
