@@ -34,7 +34,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("Caption", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.Caption = (string)value;
+				ocx.Caption = value;
 			}
 		}
 
@@ -50,7 +50,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("_Caption", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx._Caption = (string)value;
+				ocx._Caption = value;
 			}
 		}
 
@@ -66,7 +66,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cComPort", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cComPort = (System.Int16)value;
+				ocx.cComPort = value;
 			}
 		}
 
@@ -82,7 +82,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cComError", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cComError = (System.Int16)value;
+				ocx.cComError = value;
 			}
 		}
 
@@ -98,7 +98,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cAddrMode", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cAddrMode = (System.Int16)value;
+				ocx.cAddrMode = value;
 			}
 		}
 
@@ -114,7 +114,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cBusy", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cBusy = (System.Int16)value;
+				ocx.cBusy = value;
 			}
 		}
 
@@ -130,7 +130,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cComResult", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cComResult = (System.Int16)value;
+				ocx.cComResult = value;
 			}
 		}
 
@@ -146,7 +146,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cComState", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cComState = (System.Int16)value;
+				ocx.cComState = value;
 			}
 		}
 
@@ -162,7 +162,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cDbFlags", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cDbFlags = (System.Int16)value;
+				ocx.cDbFlags = value;
 			}
 		}
 
@@ -178,7 +178,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cDoCommand", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cDoCommand = (System.Int16)value;
+				ocx.cDoCommand = value;
 			}
 		}
 
@@ -194,7 +194,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cNoPreambles", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cNoPreambles = (System.Int16)value;
+				ocx.cNoPreambles = value;
 			}
 		}
 
@@ -210,7 +210,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cPollAddress", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cPollAddress = (System.Int16)value;
+				ocx.cPollAddress = value;
 			}
 		}
 
@@ -226,7 +226,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cRcvLen", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cRcvLen = (System.Int16)value;
+				ocx.cRcvLen = value;
 			}
 		}
 
@@ -242,7 +242,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cResponse1", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cResponse1 = (System.Int16)value;
+				ocx.cResponse1 = value;
 			}
 		}
 
@@ -258,7 +258,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cResponse2", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cResponse2 = (System.Int16)value;
+				ocx.cResponse2 = value;
 			}
 		}
 
@@ -274,7 +274,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00DeviceID", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00DeviceID = (System.Int16)value;
+				ocx.p00DeviceID = value;
 			}
 		}
 
@@ -290,7 +290,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00DeviceNumber", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00DeviceNumber = (System.Int32)value;
+				ocx.p00DeviceNumber = value;
 			}
 		}
 
@@ -306,7 +306,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00HardwRev", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00HardwRev = (System.Int16)value;
+				ocx.p00HardwRev = value;
 			}
 		}
 
@@ -322,7 +322,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00SoftwRev", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00SoftwRev = (System.Int16)value;
+				ocx.p00SoftwRev = value;
 			}
 		}
 
@@ -338,7 +338,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00VendorID", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00VendorID = (System.Int16)value;
+				ocx.p00VendorID = value;
 			}
 		}
 
@@ -354,7 +354,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p01Pv", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p01Pv = (System.Single)value;
+				ocx.p01Pv = value;
 			}
 		}
 
@@ -370,7 +370,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p01PvUnit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p01PvUnit = (System.Int16)value;
+				ocx.p01PvUnit = value;
 			}
 		}
 
@@ -386,7 +386,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cAction", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cAction = (System.Int16)value;
+				ocx.cAction = value;
 			}
 		}
 
@@ -402,7 +402,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p02Current", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p02Current = (System.Single)value;
+				ocx.p02Current = value;
 			}
 		}
 
@@ -418,7 +418,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p02Percent", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p02Percent = (System.Single)value;
+				ocx.p02Percent = value;
 			}
 		}
 
@@ -434,7 +434,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv1", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv1 = (System.Single)value;
+				ocx.p03Pv1 = value;
 			}
 		}
 
@@ -450,7 +450,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv1Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv1Unit = (System.Int16)value;
+				ocx.p03Pv1Unit = value;
 			}
 		}
 
@@ -466,7 +466,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv2", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv2 = (System.Single)value;
+				ocx.p03Pv2 = value;
 			}
 		}
 
@@ -482,7 +482,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv2Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv2Unit = (System.Int16)value;
+				ocx.p03Pv2Unit = value;
 			}
 		}
 
@@ -498,7 +498,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv3", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv3 = (System.Single)value;
+				ocx.p03Pv3 = value;
 			}
 		}
 
@@ -514,7 +514,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv3Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv3Unit = (System.Int16)value;
+				ocx.p03Pv3Unit = value;
 			}
 		}
 
@@ -530,7 +530,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv4", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv4 = (System.Single)value;
+				ocx.p03Pv4 = value;
 			}
 		}
 
@@ -546,7 +546,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03Pv4Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03Pv4Unit = (System.Int16)value;
+				ocx.p03Pv4Unit = value;
 			}
 		}
 
@@ -562,7 +562,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p12Message", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p12Message = (System.String)value;
+				ocx.p12Message = value;
 			}
 		}
 
@@ -578,7 +578,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p13DateDay", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p13DateDay = (System.Int16)value;
+				ocx.p13DateDay = value;
 			}
 		}
 
@@ -594,7 +594,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p13DateMonth", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p13DateMonth = (System.Int16)value;
+				ocx.p13DateMonth = value;
 			}
 		}
 
@@ -610,7 +610,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p13DateYear", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p13DateYear = (System.Int16)value;
+				ocx.p13DateYear = value;
 			}
 		}
 
@@ -626,7 +626,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p13Descriptor", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p13Descriptor = (System.String)value;
+				ocx.p13Descriptor = value;
 			}
 		}
 
@@ -642,7 +642,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p13TagName", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p13TagName = (System.String)value;
+				ocx.p13TagName = value;
 			}
 		}
 
@@ -658,7 +658,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p14LoSensLimit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p14LoSensLimit = (System.Single)value;
+				ocx.p14LoSensLimit = value;
 			}
 		}
 
@@ -674,7 +674,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p14MinSpan", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p14MinSpan = (System.Single)value;
+				ocx.p14MinSpan = value;
 			}
 		}
 
@@ -690,7 +690,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p14SensLimUnit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p14SensLimUnit = (System.Int16)value;
+				ocx.p14SensLimUnit = value;
 			}
 		}
 
@@ -706,7 +706,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p14SensSerNum", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p14SensSerNum = (System.Int32)value;
+				ocx.p14SensSerNum = value;
 			}
 		}
 
@@ -722,7 +722,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p14UpSensLimit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p14UpSensLimit = (System.Single)value;
+				ocx.p14UpSensLimit = value;
 			}
 		}
 
@@ -738,7 +738,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15AlmSelCode", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15AlmSelCode = (System.Int16)value;
+				ocx.p15AlmSelCode = value;
 			}
 		}
 
@@ -754,7 +754,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15Damping", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15Damping = (System.Single)value;
+				ocx.p15Damping = value;
 			}
 		}
 
@@ -770,7 +770,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15LabDistCode", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15LabDistCode = (System.Int16)value;
+				ocx.p15LabDistCode = value;
 			}
 		}
 
@@ -786,7 +786,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15LoRange", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15LoRange = (System.Single)value;
+				ocx.p15LoRange = value;
 			}
 		}
 
@@ -802,7 +802,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15RangeUnit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15RangeUnit = (System.Int16)value;
+				ocx.p15RangeUnit = value;
 			}
 		}
 
@@ -818,7 +818,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15UpRange", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15UpRange = (System.Single)value;
+				ocx.p15UpRange = value;
 			}
 		}
 
@@ -834,7 +834,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15XferFuncCode", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15XferFuncCode = (System.Int16)value;
+				ocx.p15XferFuncCode = value;
 			}
 		}
 
@@ -850,7 +850,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cNoRetries", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cNoRetries = (System.Int16)value;
+				ocx.cNoRetries = value;
 			}
 		}
 
@@ -866,7 +866,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15WriteProtCode", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15WriteProtCode = (System.Int16)value;
+				ocx.p15WriteProtCode = value;
 			}
 		}
 
@@ -882,7 +882,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00sVendor", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00sVendor = (System.String)value;
+				ocx.p00sVendor = value;
 			}
 		}
 
@@ -898,7 +898,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p01sPvUnit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p01sPvUnit = (System.String)value;
+				ocx.p01sPvUnit = value;
 			}
 		}
 
@@ -914,7 +914,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03sPv1Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03sPv1Unit = (System.String)value;
+				ocx.p03sPv1Unit = value;
 			}
 		}
 
@@ -930,7 +930,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03sPv2Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03sPv2Unit = (System.String)value;
+				ocx.p03sPv2Unit = value;
 			}
 		}
 
@@ -946,7 +946,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03sPv3Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03sPv3Unit = (System.String)value;
+				ocx.p03sPv3Unit = value;
 			}
 		}
 
@@ -962,7 +962,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p14sSensLimUnit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p14sSensLimUnit = (System.String)value;
+				ocx.p14sSensLimUnit = value;
 			}
 		}
 
@@ -978,7 +978,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p15sRangeUnit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p15sRangeUnit = (System.String)value;
+				ocx.p15sRangeUnit = value;
 			}
 		}
 
@@ -994,7 +994,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00HartFlags", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00HartFlags = (System.Int16)value;
+				ocx.p00HartFlags = value;
 			}
 		}
 
@@ -1010,7 +1010,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p00DevRev", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p00DevRev = (System.Int16)value;
+				ocx.p00DevRev = value;
 			}
 		}
 
@@ -1026,7 +1026,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xFloat", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xFloat = (System.Single)value;
+				ocx.xFloat = value;
 			}
 		}
 
@@ -1042,7 +1042,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xInt16", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xInt16 = (System.Int16)value;
+				ocx.xInt16 = value;
 			}
 		}
 
@@ -1058,7 +1058,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xInt24", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xInt24 = (System.Int32)value;
+				ocx.xInt24 = value;
 			}
 		}
 
@@ -1074,7 +1074,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xInt8", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xInt8 = (System.Int16)value;
+				ocx.xInt8 = value;
 			}
 		}
 
@@ -1090,7 +1090,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xInt32", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xInt32 = (System.Int32)value;
+				ocx.xInt32 = value;
 			}
 		}
 
@@ -1106,7 +1106,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xPackedASCII", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xPackedASCII = (System.String)value;
+				ocx.xPackedASCII = value;
 			}
 		}
 
@@ -1122,7 +1122,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xReqLen", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xReqLen = (System.Int16)value;
+				ocx.xReqLen = value;
 			}
 		}
 
@@ -1138,7 +1138,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xOffset", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xOffset = (System.Int16)value;
+				ocx.xOffset = value;
 			}
 		}
 
@@ -1154,7 +1154,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xString", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xString = (System.String)value;
+				ocx.xString = value;
 			}
 		}
 
@@ -1170,7 +1170,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("p03sPv4Unit", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.p03sPv4Unit = (System.String)value;
+				ocx.p03sPv4Unit = value;
 			}
 		}
 
@@ -1186,7 +1186,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xPackedASCIILen", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xPackedASCIILen = (System.Int16)value;
+				ocx.xPackedASCIILen = value;
 			}
 		}
 
@@ -1202,7 +1202,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xStringLen", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xStringLen = (System.Int16)value;
+				ocx.xStringLen = value;
 			}
 		}
 
@@ -1218,7 +1218,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("xUnitString", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.xUnitString = (System.String)value;
+				ocx.xUnitString = value;
 			}
 		}
 
@@ -1234,7 +1234,7 @@ namespace AxBAHART5132Lib
 			set
 			{
 				if(ocx == null) throw new AxHost.InvalidActiveXStateException("cFrameAlyst", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.cFrameAlyst = (System.Int16)value;
+				ocx.cFrameAlyst = value;
 			}
 		}
 
@@ -1252,8 +1252,7 @@ namespace AxBAHART5132Lib
 		public virtual int ShowDialog()
 		{
 			if(ocx == null) throw new AxHost.InvalidActiveXStateException("ShowDialog", AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (System.Int32)ocx.ShowDialog();
-			return retVal;
+			return ocx.ShowDialog();
 		}
 
 		public virtual void AboutBox()

@@ -15,846 +15,846 @@ namespace BAHART5132Lib
     public interface _DBahart5132
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(75)))]
+        [DispId(75)]
         int ShowDialog();
         
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(-552)))]
+        [DispId(-552)]
         void AboutBox();
         
-        [DispId(((int)(-518)))]
+        [DispId(-518)]
         string Caption
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(-518)))]
+            [DispId(-518)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(-518)))]
+            [DispId(-518)]
             set;
         }
         
-        [DispId(((int)(0)))]
+        [DispId(0)]
         string _Caption
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(0)))]
+            [DispId(0)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(0)))]
+            [DispId(0)]
             set;
         }
         
-        [DispId(((int)(1)))]
+        [DispId(1)]
         short cComPort
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(1)))]
+            [DispId(1)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(1)))]
+            [DispId(1)]
             set;
         }
         
-        [DispId(((int)(2)))]
+        [DispId(2)]
         short cComError
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(2)))]
+            [DispId(2)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(2)))]
+            [DispId(2)]
             set;
         }
         
-        [DispId(((int)(3)))]
+        [DispId(3)]
         short cAddrMode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(3)))]
+            [DispId(3)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(3)))]
+            [DispId(3)]
             set;
         }
         
-        [DispId(((int)(4)))]
+        [DispId(4)]
         short cBusy
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(4)))]
+            [DispId(4)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(4)))]
+            [DispId(4)]
             set;
         }
         
-        [DispId(((int)(5)))]
+        [DispId(5)]
         short cComResult
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(5)))]
+            [DispId(5)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(5)))]
+            [DispId(5)]
             set;
         }
         
-        [DispId(((int)(6)))]
+        [DispId(6)]
         short cComState
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(6)))]
+            [DispId(6)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(6)))]
+            [DispId(6)]
             set;
         }
         
-        [DispId(((int)(7)))]
+        [DispId(7)]
         short cDbFlags
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(7)))]
+            [DispId(7)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(7)))]
+            [DispId(7)]
             set;
         }
         
-        [DispId(((int)(8)))]
+        [DispId(8)]
         short cDoCommand
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(8)))]
+            [DispId(8)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(8)))]
+            [DispId(8)]
             set;
         }
         
-        [DispId(((int)(9)))]
+        [DispId(9)]
         short cNoPreambles
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(9)))]
+            [DispId(9)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(9)))]
+            [DispId(9)]
             set;
         }
         
-        [DispId(((int)(10)))]
+        [DispId(10)]
         short cPollAddress
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(10)))]
+            [DispId(10)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(10)))]
+            [DispId(10)]
             set;
         }
         
-        [DispId(((int)(11)))]
+        [DispId(11)]
         short cRcvLen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(11)))]
+            [DispId(11)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(11)))]
+            [DispId(11)]
             set;
         }
         
-        [DispId(((int)(12)))]
+        [DispId(12)]
         short cResponse1
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(12)))]
+            [DispId(12)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(12)))]
+            [DispId(12)]
             set;
         }
         
-        [DispId(((int)(13)))]
+        [DispId(13)]
         short cResponse2
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(13)))]
+            [DispId(13)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(13)))]
+            [DispId(13)]
             set;
         }
         
-        [DispId(((int)(14)))]
+        [DispId(14)]
         short p00DeviceID
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(14)))]
+            [DispId(14)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(14)))]
+            [DispId(14)]
             set;
         }
         
-        [DispId(((int)(15)))]
+        [DispId(15)]
         int p00DeviceNumber
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(15)))]
+            [DispId(15)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(15)))]
+            [DispId(15)]
             set;
         }
         
-        [DispId(((int)(16)))]
+        [DispId(16)]
         short p00HardwRev
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(16)))]
+            [DispId(16)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(16)))]
+            [DispId(16)]
             set;
         }
         
-        [DispId(((int)(17)))]
+        [DispId(17)]
         short p00SoftwRev
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(17)))]
+            [DispId(17)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(17)))]
+            [DispId(17)]
             set;
         }
         
-        [DispId(((int)(18)))]
+        [DispId(18)]
         short p00VendorID
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(18)))]
+            [DispId(18)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(18)))]
+            [DispId(18)]
             set;
         }
         
-        [DispId(((int)(19)))]
+        [DispId(19)]
         float p01Pv
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(19)))]
+            [DispId(19)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(19)))]
+            [DispId(19)]
             set;
         }
         
-        [DispId(((int)(20)))]
+        [DispId(20)]
         short p01PvUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(20)))]
+            [DispId(20)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(20)))]
+            [DispId(20)]
             set;
         }
         
-        [DispId(((int)(21)))]
+        [DispId(21)]
         short cAction
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(21)))]
+            [DispId(21)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(21)))]
+            [DispId(21)]
             set;
         }
         
-        [DispId(((int)(22)))]
+        [DispId(22)]
         float p02Current
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(22)))]
+            [DispId(22)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(22)))]
+            [DispId(22)]
             set;
         }
         
-        [DispId(((int)(23)))]
+        [DispId(23)]
         float p02Percent
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(23)))]
+            [DispId(23)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(23)))]
+            [DispId(23)]
             set;
         }
         
-        [DispId(((int)(24)))]
+        [DispId(24)]
         float p03Pv1
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(24)))]
+            [DispId(24)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(24)))]
+            [DispId(24)]
             set;
         }
         
-        [DispId(((int)(25)))]
+        [DispId(25)]
         short p03Pv1Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(25)))]
+            [DispId(25)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(25)))]
+            [DispId(25)]
             set;
         }
         
-        [DispId(((int)(26)))]
+        [DispId(26)]
         float p03Pv2
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(26)))]
+            [DispId(26)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(26)))]
+            [DispId(26)]
             set;
         }
         
-        [DispId(((int)(27)))]
+        [DispId(27)]
         short p03Pv2Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(27)))]
+            [DispId(27)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(27)))]
+            [DispId(27)]
             set;
         }
         
-        [DispId(((int)(28)))]
+        [DispId(28)]
         float p03Pv3
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(28)))]
+            [DispId(28)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(28)))]
+            [DispId(28)]
             set;
         }
         
-        [DispId(((int)(29)))]
+        [DispId(29)]
         short p03Pv3Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(29)))]
+            [DispId(29)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(29)))]
+            [DispId(29)]
             set;
         }
         
-        [DispId(((int)(30)))]
+        [DispId(30)]
         float p03Pv4
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(30)))]
+            [DispId(30)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(30)))]
+            [DispId(30)]
             set;
         }
         
-        [DispId(((int)(31)))]
+        [DispId(31)]
         short p03Pv4Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(31)))]
+            [DispId(31)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(31)))]
+            [DispId(31)]
             set;
         }
         
-        [DispId(((int)(32)))]
+        [DispId(32)]
         string p12Message
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(32)))]
+            [DispId(32)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(32)))]
+            [DispId(32)]
             set;
         }
         
-        [DispId(((int)(33)))]
+        [DispId(33)]
         short p13DateDay
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(33)))]
+            [DispId(33)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(33)))]
+            [DispId(33)]
             set;
         }
         
-        [DispId(((int)(34)))]
+        [DispId(34)]
         short p13DateMonth
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(34)))]
+            [DispId(34)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(34)))]
+            [DispId(34)]
             set;
         }
         
-        [DispId(((int)(35)))]
+        [DispId(35)]
         short p13DateYear
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(35)))]
+            [DispId(35)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(35)))]
+            [DispId(35)]
             set;
         }
         
-        [DispId(((int)(36)))]
+        [DispId(36)]
         string p13Descriptor
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(36)))]
+            [DispId(36)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(36)))]
+            [DispId(36)]
             set;
         }
         
-        [DispId(((int)(37)))]
+        [DispId(37)]
         string p13TagName
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(37)))]
+            [DispId(37)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(37)))]
+            [DispId(37)]
             set;
         }
         
-        [DispId(((int)(38)))]
+        [DispId(38)]
         float p14LoSensLimit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(38)))]
+            [DispId(38)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(38)))]
+            [DispId(38)]
             set;
         }
         
-        [DispId(((int)(39)))]
+        [DispId(39)]
         float p14MinSpan
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(39)))]
+            [DispId(39)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(39)))]
+            [DispId(39)]
             set;
         }
         
-        [DispId(((int)(40)))]
+        [DispId(40)]
         short p14SensLimUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(40)))]
+            [DispId(40)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(40)))]
+            [DispId(40)]
             set;
         }
         
-        [DispId(((int)(41)))]
+        [DispId(41)]
         int p14SensSerNum
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(41)))]
+            [DispId(41)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(41)))]
+            [DispId(41)]
             set;
         }
         
-        [DispId(((int)(42)))]
+        [DispId(42)]
         float p14UpSensLimit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(42)))]
+            [DispId(42)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(42)))]
+            [DispId(42)]
             set;
         }
         
-        [DispId(((int)(43)))]
+        [DispId(43)]
         short p15AlmSelCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(43)))]
+            [DispId(43)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(43)))]
+            [DispId(43)]
             set;
         }
         
-        [DispId(((int)(44)))]
+        [DispId(44)]
         float p15Damping
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(44)))]
+            [DispId(44)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(44)))]
+            [DispId(44)]
             set;
         }
         
-        [DispId(((int)(45)))]
+        [DispId(45)]
         short p15LabDistCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(45)))]
+            [DispId(45)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(45)))]
+            [DispId(45)]
             set;
         }
         
-        [DispId(((int)(46)))]
+        [DispId(46)]
         float p15LoRange
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(46)))]
+            [DispId(46)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(46)))]
+            [DispId(46)]
             set;
         }
         
-        [DispId(((int)(47)))]
+        [DispId(47)]
         short p15RangeUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(47)))]
+            [DispId(47)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(47)))]
+            [DispId(47)]
             set;
         }
         
-        [DispId(((int)(48)))]
+        [DispId(48)]
         float p15UpRange
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(48)))]
+            [DispId(48)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(48)))]
+            [DispId(48)]
             set;
         }
         
-        [DispId(((int)(49)))]
+        [DispId(49)]
         short p15XferFuncCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(49)))]
+            [DispId(49)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(49)))]
+            [DispId(49)]
             set;
         }
         
-        [DispId(((int)(50)))]
+        [DispId(50)]
         short cNoRetries
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(50)))]
+            [DispId(50)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(50)))]
+            [DispId(50)]
             set;
         }
         
-        [DispId(((int)(51)))]
+        [DispId(51)]
         short p15WriteProtCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(51)))]
+            [DispId(51)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(51)))]
+            [DispId(51)]
             set;
         }
         
-        [DispId(((int)(52)))]
+        [DispId(52)]
         string p00sVendor
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(52)))]
+            [DispId(52)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(52)))]
+            [DispId(52)]
             set;
         }
         
-        [DispId(((int)(53)))]
+        [DispId(53)]
         string p01sPvUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(53)))]
+            [DispId(53)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(53)))]
+            [DispId(53)]
             set;
         }
         
-        [DispId(((int)(54)))]
+        [DispId(54)]
         string p03sPv1Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(54)))]
+            [DispId(54)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(54)))]
+            [DispId(54)]
             set;
         }
         
-        [DispId(((int)(55)))]
+        [DispId(55)]
         string p03sPv2Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(55)))]
+            [DispId(55)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(55)))]
+            [DispId(55)]
             set;
         }
         
-        [DispId(((int)(56)))]
+        [DispId(56)]
         string p03sPv3Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(56)))]
+            [DispId(56)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(56)))]
+            [DispId(56)]
             set;
         }
         
-        [DispId(((int)(57)))]
+        [DispId(57)]
         string p14sSensLimUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(57)))]
+            [DispId(57)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(57)))]
+            [DispId(57)]
             set;
         }
         
-        [DispId(((int)(58)))]
+        [DispId(58)]
         string p15sRangeUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(58)))]
+            [DispId(58)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(58)))]
+            [DispId(58)]
             set;
         }
         
-        [DispId(((int)(59)))]
+        [DispId(59)]
         short p00HartFlags
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(59)))]
+            [DispId(59)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(59)))]
+            [DispId(59)]
             set;
         }
         
-        [DispId(((int)(60)))]
+        [DispId(60)]
         short p00DevRev
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(60)))]
+            [DispId(60)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(60)))]
+            [DispId(60)]
             set;
         }
         
-        [DispId(((int)(67)))]
+        [DispId(67)]
         float xFloat
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(67)))]
+            [DispId(67)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(67)))]
+            [DispId(67)]
             set;
         }
         
-        [DispId(((int)(68)))]
+        [DispId(68)]
         short xInt16
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(68)))]
+            [DispId(68)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(68)))]
+            [DispId(68)]
             set;
         }
         
-        [DispId(((int)(69)))]
+        [DispId(69)]
         int xInt24
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(69)))]
+            [DispId(69)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(69)))]
+            [DispId(69)]
             set;
         }
         
-        [DispId(((int)(70)))]
+        [DispId(70)]
         short xInt8
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(70)))]
+            [DispId(70)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(70)))]
+            [DispId(70)]
             set;
         }
         
-        [DispId(((int)(71)))]
+        [DispId(71)]
         int xInt32
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(71)))]
+            [DispId(71)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(71)))]
+            [DispId(71)]
             set;
         }
         
-        [DispId(((int)(72)))]
+        [DispId(72)]
         string xPackedASCII
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(72)))]
+            [DispId(72)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(72)))]
+            [DispId(72)]
             set;
         }
         
-        [DispId(((int)(61)))]
+        [DispId(61)]
         short xReqLen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(61)))]
+            [DispId(61)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(61)))]
+            [DispId(61)]
             set;
         }
         
-        [DispId(((int)(62)))]
+        [DispId(62)]
         short xOffset
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(62)))]
+            [DispId(62)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(62)))]
+            [DispId(62)]
             set;
         }
         
-        [DispId(((int)(73)))]
+        [DispId(73)]
         string xString
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(73)))]
+            [DispId(73)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(73)))]
+            [DispId(73)]
             set;
         }
         
-        [DispId(((int)(63)))]
+        [DispId(63)]
         string p03sPv4Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(63)))]
+            [DispId(63)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(63)))]
+            [DispId(63)]
             set;
         }
         
-        [DispId(((int)(64)))]
+        [DispId(64)]
         short xPackedASCIILen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(64)))]
+            [DispId(64)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(64)))]
+            [DispId(64)]
             set;
         }
         
-        [DispId(((int)(65)))]
+        [DispId(65)]
         short xStringLen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(65)))]
+            [DispId(65)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(65)))]
+            [DispId(65)]
             set;
         }
         
-        [DispId(((int)(74)))]
+        [DispId(74)]
         string xUnitString
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(74)))]
+            [DispId(74)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(74)))]
+            [DispId(74)]
             set;
         }
         
-        [DispId(((int)(66)))]
+        [DispId(66)]
         short cFrameAlyst
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(66)))]
+            [DispId(66)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(66)))]
+            [DispId(66)]
             set;
         }
     }
@@ -868,847 +868,847 @@ namespace BAHART5132Lib
     public class Bahart5132Class : _DBahart5132, Bahart5132, _DBahart5132Events_Event
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(75)))]
+        [DispId(75)]
         public virtual extern int ShowDialog();
 
         // method AboutBox
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(-552)))]
+        [DispId(-552)]
         public virtual extern void AboutBox();
 
-        [DispId(((int)(-518)))]
+        [DispId(-518)]
         public virtual extern string Caption
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(-518)))]
+            [DispId(-518)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(-518)))]
+            [DispId(-518)]
             set;
         }
 
-        [DispId(((int)(0)))]
+        [DispId(0)]
         public virtual extern string _Caption
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(0)))]
+            [DispId(0)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(0)))]
+            [DispId(0)]
             set;
         }
 
-        [DispId(((int)(1)))]
+        [DispId(1)]
         public virtual extern short cComPort
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(1)))]
+            [DispId(1)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(1)))]
+            [DispId(1)]
             set;
         }
 
-        [DispId(((int)(2)))]
+        [DispId(2)]
         public virtual extern short cComError
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(2)))]
+            [DispId(2)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(2)))]
+            [DispId(2)]
             set;
         }
 
-        [DispId(((int)(3)))]
+        [DispId(3)]
         public virtual extern short cAddrMode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(3)))]
+            [DispId(3)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(3)))]
+            [DispId(3)]
             set;
         }
 
-        [DispId(((int)(4)))]
+        [DispId(4)]
         public virtual extern short cBusy
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(4)))]
+            [DispId(4)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(4)))]
+            [DispId(4)]
             set;
         }
 
-        [DispId(((int)(5)))]
+        [DispId(5)]
         public virtual extern short cComResult
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(5)))]
+            [DispId(5)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(5)))]
+            [DispId(5)]
             set;
         }
 
-        [DispId(((int)(6)))]
+        [DispId(6)]
         public virtual extern short cComState
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(6)))]
+            [DispId(6)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(6)))]
+            [DispId(6)]
             set;
         }
 
-        [DispId(((int)(7)))]
+        [DispId(7)]
         public virtual extern short cDbFlags
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(7)))]
+            [DispId(7)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(7)))]
+            [DispId(7)]
             set;
         }
 
-        [DispId(((int)(8)))]
+        [DispId(8)]
         public virtual extern short cDoCommand
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(8)))]
+            [DispId(8)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(8)))]
+            [DispId(8)]
             set;
         }
 
-        [DispId(((int)(9)))]
+        [DispId(9)]
         public virtual extern short cNoPreambles
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(9)))]
+            [DispId(9)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(9)))]
+            [DispId(9)]
             set;
         }
 
-        [DispId(((int)(10)))]
+        [DispId(10)]
         public virtual extern short cPollAddress
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(10)))]
+            [DispId(10)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(10)))]
+            [DispId(10)]
             set;
         }
 
-        [DispId(((int)(11)))]
+        [DispId(11)]
         public virtual extern short cRcvLen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(11)))]
+            [DispId(11)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(11)))]
+            [DispId(11)]
             set;
         }
 
-        [DispId(((int)(12)))]
+        [DispId(12)]
         public virtual extern short cResponse1
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(12)))]
+            [DispId(12)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(12)))]
+            [DispId(12)]
             set;
         }
 
-        [DispId(((int)(13)))]
+        [DispId(13)]
         public virtual extern short cResponse2
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(13)))]
+            [DispId(13)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(13)))]
+            [DispId(13)]
             set;
         }
 
-        [DispId(((int)(14)))]
+        [DispId(14)]
         public virtual extern short p00DeviceID
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(14)))]
+            [DispId(14)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(14)))]
+            [DispId(14)]
             set;
         }
 
-        [DispId(((int)(15)))]
+        [DispId(15)]
         public virtual extern int p00DeviceNumber
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(15)))]
+            [DispId(15)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(15)))]
+            [DispId(15)]
             set;
         }
 
-        [DispId(((int)(16)))]
+        [DispId(16)]
         public virtual extern short p00HardwRev
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(16)))]
+            [DispId(16)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(16)))]
+            [DispId(16)]
             set;
         }
 
-        [DispId(((int)(17)))]
+        [DispId(17)]
         public virtual extern short p00SoftwRev
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(17)))]
+            [DispId(17)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(17)))]
+            [DispId(17)]
             set;
         }
 
-        [DispId(((int)(18)))]
+        [DispId(18)]
         public virtual extern short p00VendorID
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(18)))]
+            [DispId(18)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(18)))]
+            [DispId(18)]
             set;
         }
 
-        [DispId(((int)(19)))]
+        [DispId(19)]
         public virtual extern float p01Pv
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(19)))]
+            [DispId(19)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(19)))]
+            [DispId(19)]
             set;
         }
 
-        [DispId(((int)(20)))]
+        [DispId(20)]
         public virtual extern short p01PvUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(20)))]
+            [DispId(20)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(20)))]
+            [DispId(20)]
             set;
         }
 
-        [DispId(((int)(21)))]
+        [DispId(21)]
         public virtual extern short cAction
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(21)))]
+            [DispId(21)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(21)))]
+            [DispId(21)]
             set;
         }
 
-        [DispId(((int)(22)))]
+        [DispId(22)]
         public virtual extern float p02Current
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(22)))]
+            [DispId(22)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(22)))]
+            [DispId(22)]
             set;
         }
 
-        [DispId(((int)(23)))]
+        [DispId(23)]
         public virtual extern float p02Percent
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(23)))]
+            [DispId(23)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(23)))]
+            [DispId(23)]
             set;
         }
 
-        [DispId(((int)(24)))]
+        [DispId(24)]
         public virtual extern float p03Pv1
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(24)))]
+            [DispId(24)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(24)))]
+            [DispId(24)]
             set;
         }
 
-        [DispId(((int)(25)))]
+        [DispId(25)]
         public virtual extern short p03Pv1Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(25)))]
+            [DispId(25)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(25)))]
+            [DispId(25)]
             set;
         }
 
-        [DispId(((int)(26)))]
+        [DispId(26)]
         public virtual extern float p03Pv2
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(26)))]
+            [DispId(26)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(26)))]
+            [DispId(26)]
             set;
         }
 
-        [DispId(((int)(27)))]
+        [DispId(27)]
         public virtual extern short p03Pv2Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(27)))]
+            [DispId(27)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(27)))]
+            [DispId(27)]
             set;
         }
 
-        [DispId(((int)(28)))]
+        [DispId(28)]
         public virtual extern float p03Pv3
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(28)))]
+            [DispId(28)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(28)))]
+            [DispId(28)]
             set;
         }
 
-        [DispId(((int)(29)))]
+        [DispId(29)]
         public virtual extern short p03Pv3Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(29)))]
+            [DispId(29)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(29)))]
+            [DispId(29)]
             set;
         }
 
-        [DispId(((int)(30)))]
+        [DispId(30)]
         public virtual extern float p03Pv4
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(30)))]
+            [DispId(30)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(30)))]
+            [DispId(30)]
             set;
         }
 
-        [DispId(((int)(31)))]
+        [DispId(31)]
         public virtual extern short p03Pv4Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(31)))]
+            [DispId(31)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(31)))]
+            [DispId(31)]
             set;
         }
 
-        [DispId(((int)(32)))]
+        [DispId(32)]
         public virtual extern string p12Message
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(32)))]
+            [DispId(32)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(32)))]
+            [DispId(32)]
             set;
         }
 
-        [DispId(((int)(33)))]
+        [DispId(33)]
         public virtual extern short p13DateDay
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(33)))]
+            [DispId(33)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(33)))]
+            [DispId(33)]
             set;
         }
 
-        [DispId(((int)(34)))]
+        [DispId(34)]
         public virtual extern short p13DateMonth
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(34)))]
+            [DispId(34)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(34)))]
+            [DispId(34)]
             set;
         }
 
-        [DispId(((int)(35)))]
+        [DispId(35)]
         public virtual extern short p13DateYear
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(35)))]
+            [DispId(35)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(35)))]
+            [DispId(35)]
             set;
         }
 
-        [DispId(((int)(36)))]
+        [DispId(36)]
         public virtual extern string p13Descriptor
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(36)))]
+            [DispId(36)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(36)))]
+            [DispId(36)]
             set;
         }
 
-        [DispId(((int)(37)))]
+        [DispId(37)]
         public virtual extern string p13TagName
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(37)))]
+            [DispId(37)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(37)))]
+            [DispId(37)]
             set;
         }
 
-        [DispId(((int)(38)))]
+        [DispId(38)]
         public virtual extern float p14LoSensLimit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(38)))]
+            [DispId(38)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(38)))]
+            [DispId(38)]
             set;
         }
 
-        [DispId(((int)(39)))]
+        [DispId(39)]
         public virtual extern float p14MinSpan
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(39)))]
+            [DispId(39)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(39)))]
+            [DispId(39)]
             set;
         }
 
-        [DispId(((int)(40)))]
+        [DispId(40)]
         public virtual extern short p14SensLimUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(40)))]
+            [DispId(40)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(40)))]
+            [DispId(40)]
             set;
         }
 
-        [DispId(((int)(41)))]
+        [DispId(41)]
         public virtual extern int p14SensSerNum
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(41)))]
+            [DispId(41)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(41)))]
+            [DispId(41)]
             set;
         }
 
-        [DispId(((int)(42)))]
+        [DispId(42)]
         public virtual extern float p14UpSensLimit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(42)))]
+            [DispId(42)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(42)))]
+            [DispId(42)]
             set;
         }
 
-        [DispId(((int)(43)))]
+        [DispId(43)]
         public virtual extern short p15AlmSelCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(43)))]
+            [DispId(43)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(43)))]
+            [DispId(43)]
             set;
         }
 
-        [DispId(((int)(44)))]
+        [DispId(44)]
         public virtual extern float p15Damping
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(44)))]
+            [DispId(44)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(44)))]
+            [DispId(44)]
             set;
         }
 
-        [DispId(((int)(45)))]
+        [DispId(45)]
         public virtual extern short p15LabDistCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(45)))]
+            [DispId(45)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(45)))]
+            [DispId(45)]
             set;
         }
 
-        [DispId(((int)(46)))]
+        [DispId(46)]
         public virtual extern float p15LoRange
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(46)))]
+            [DispId(46)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(46)))]
+            [DispId(46)]
             set;
         }
 
-        [DispId(((int)(47)))]
+        [DispId(47)]
         public virtual extern short p15RangeUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(47)))]
+            [DispId(47)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(47)))]
+            [DispId(47)]
             set;
         }
 
-        [DispId(((int)(48)))]
+        [DispId(48)]
         public virtual extern float p15UpRange
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(48)))]
+            [DispId(48)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(48)))]
+            [DispId(48)]
             set;
         }
 
-        [DispId(((int)(49)))]
+        [DispId(49)]
         public virtual extern short p15XferFuncCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(49)))]
+            [DispId(49)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(49)))]
+            [DispId(49)]
             set;
         }
 
-        [DispId(((int)(50)))]
+        [DispId(50)]
         public virtual extern short cNoRetries
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(50)))]
+            [DispId(50)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(50)))]
+            [DispId(50)]
             set;
         }
 
-        [DispId(((int)(51)))]
+        [DispId(51)]
         public virtual extern short p15WriteProtCode
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(51)))]
+            [DispId(51)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(51)))]
+            [DispId(51)]
             set;
         }
 
-        [DispId(((int)(52)))]
+        [DispId(52)]
         public virtual extern string p00sVendor
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(52)))]
+            [DispId(52)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(52)))]
+            [DispId(52)]
             set;
         }
 
-        [DispId(((int)(53)))]
+        [DispId(53)]
         public virtual extern string p01sPvUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(53)))]
+            [DispId(53)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(53)))]
+            [DispId(53)]
             set;
         }
 
-        [DispId(((int)(54)))]
+        [DispId(54)]
         public virtual extern string p03sPv1Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(54)))]
+            [DispId(54)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(54)))]
+            [DispId(54)]
             set;
         }
 
-        [DispId(((int)(55)))]
+        [DispId(55)]
         public virtual extern string p03sPv2Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(55)))]
+            [DispId(55)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(55)))]
+            [DispId(55)]
             set;
         }
 
-        [DispId(((int)(56)))]
+        [DispId(56)]
         public virtual extern string p03sPv3Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(56)))]
+            [DispId(56)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(56)))]
+            [DispId(56)]
             set;
         }
 
-        [DispId(((int)(57)))]
+        [DispId(57)]
         public virtual extern string p14sSensLimUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(57)))]
+            [DispId(57)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(57)))]
+            [DispId(57)]
             set;
         }
 
-        [DispId(((int)(58)))]
+        [DispId(58)]
         public virtual extern string p15sRangeUnit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(58)))]
+            [DispId(58)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(58)))]
+            [DispId(58)]
             set;
         }
 
-        [DispId(((int)(59)))]
+        [DispId(59)]
         public virtual extern short p00HartFlags
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(59)))]
+            [DispId(59)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(59)))]
+            [DispId(59)]
             set;
         }
 
-        [DispId(((int)(60)))]
+        [DispId(60)]
         public virtual extern short p00DevRev
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(60)))]
+            [DispId(60)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(60)))]
+            [DispId(60)]
             set;
         }
 
-        [DispId(((int)(67)))]
+        [DispId(67)]
         public virtual extern float xFloat
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(67)))]
+            [DispId(67)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(67)))]
+            [DispId(67)]
             set;
         }
 
-        [DispId(((int)(68)))]
+        [DispId(68)]
         public virtual extern short xInt16
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(68)))]
+            [DispId(68)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(68)))]
+            [DispId(68)]
             set;
         }
 
-        [DispId(((int)(69)))]
+        [DispId(69)]
         public virtual extern int xInt24
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(69)))]
+            [DispId(69)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(69)))]
+            [DispId(69)]
             set;
         }
 
-        [DispId(((int)(70)))]
+        [DispId(70)]
         public virtual extern short xInt8
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(70)))]
+            [DispId(70)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(70)))]
+            [DispId(70)]
             set;
         }
 
-        [DispId(((int)(71)))]
+        [DispId(71)]
         public virtual extern int xInt32
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(71)))]
+            [DispId(71)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(71)))]
+            [DispId(71)]
             set;
         }
 
-        [DispId(((int)(72)))]
+        [DispId(72)]
         public virtual extern string xPackedASCII
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(72)))]
+            [DispId(72)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(72)))]
+            [DispId(72)]
             set;
         }
 
-        [DispId(((int)(61)))]
+        [DispId(61)]
         public virtual extern short xReqLen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(61)))]
+            [DispId(61)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(61)))]
+            [DispId(61)]
             set;
         }
 
-        [DispId(((int)(62)))]
+        [DispId(62)]
         public virtual extern short xOffset
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(62)))]
+            [DispId(62)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(62)))]
+            [DispId(62)]
             set;
         }
 
-        [DispId(((int)(73)))]
+        [DispId(73)]
         public virtual extern string xString
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(73)))]
+            [DispId(73)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(73)))]
+            [DispId(73)]
             set;
         }
 
-        [DispId(((int)(63)))]
+        [DispId(63)]
         public virtual extern string p03sPv4Unit
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(63)))]
+            [DispId(63)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(63)))]
+            [DispId(63)]
             set;
         }
 
-        [DispId(((int)(64)))]
+        [DispId(64)]
         public virtual extern short xPackedASCIILen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(64)))]
+            [DispId(64)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(64)))]
+            [DispId(64)]
             set;
         }
 
-        [DispId(((int)(65)))]
+        [DispId(65)]
         public virtual extern short xStringLen
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(65)))]
+            [DispId(65)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(65)))]
+            [DispId(65)]
             set;
         }
 
-        [DispId(((int)(74)))]
+        [DispId(74)]
         public virtual extern string xUnitString
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(74)))]
+            [DispId(74)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(74)))]
+            [DispId(74)]
             set;
         }
 
-        [DispId(((int)(66)))]
+        [DispId(66)]
         public virtual extern short cFrameAlyst
         {
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(66)))]
+            [DispId(66)]
             get;
             [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-            [DispId(((int)(66)))]
+            [DispId(66)]
             set;
         }
 
@@ -1737,23 +1737,23 @@ namespace BAHART5132Lib
     public interface _DBahart5132Events
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(1)))]
+        [DispId(1)]
         void xPropertyChanged();
         
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(2)))]
+        [DispId(2)]
         void Result(ref short iAction, ref short iCommand, ref short iResult);
         
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(3)))]
+        [DispId(3)]
         void Busy(ref short iBusy);
         
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(4)))]
+        [DispId(4)]
         void FrameAlystEnd();
         
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
-        [DispId(((int)(5)))]
+        [DispId(5)]
         void Notify(ref short WhatEvent);
     }
     
