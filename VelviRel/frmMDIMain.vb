@@ -92,13 +92,11 @@ Try
         '*** OpenForms mit anderem Tag
         '-------------------------------------
         Dim fOpen As Form
-        Dim size As Drawing.Size
 510:    For Each fOpen In My.Application.OpenForms
 15:            If Not Object.Equals(fOpen.Tag, Tag) Then
                 ' A form with no MaximumSize set reports 0 x 0, and the form is then sized from
                 ' that.
-                size = fOpen.MaximumSize
-                fOpen.Size = size
+                fOpen.Size = fOpen.MaximumSize
             End If
         Next
         '

@@ -7,8 +7,6 @@ Partial Friend Class frmRHE12Setup
 	
 	Private Sub cmdSetupDownload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupDownload.Click
 		
-		Dim ErrorText As String
-		
 		On Error GoTo local_error
         frmVelviRel.cmdStop_Click(Nothing, New System.EventArgs())
 		chkReadVariables.CheckState = System.Windows.Forms.CheckState.Unchecked
@@ -16,7 +14,7 @@ Partial Friend Class frmRHE12Setup
 		cmdSetCalibration.Visible = False
 		frmVelviRelInfo.Show()
         ' This exits before the download flag is set, so there is nothing to reset.
-        If frmVelviRel.IsCommunicationPossible = False Then frmVelviRelInfo.Close() : ErrorText = "ERR0001" : MsgBox(mUtil.GetMsgText(ErrorText), MsgBoxStyle.OkOnly, "VelviRel Error") : Exit Sub
+        If frmVelviRel.IsCommunicationPossible = False Then frmVelviRelInfo.Close() : MsgBox(mUtil.GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error") : Exit Sub
 		' While this flag is set, the ValueChanged and KeyPress handlers do not show the set
 		' buttons, so filling the screen from the device does not look like a user edit. Every
 		' error path clears it again.
@@ -211,8 +209,6 @@ local_error:
 	
 	Private Sub cmdSetupDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetupDefault.Click
 		
-		Dim ErrorText As String
-		Dim ResultText As String
 		Dim Button As Integer
 		Dim Index As Integer
 		' Index 0 is not used; the commands are sent from 1 to 14 in order.
@@ -247,15 +243,12 @@ local_error:
         commands(13) = "+Z0"
         commands(14) = "+W0"
 		
-		ErrorText = "MSG0017"
-		ResultText = mUtil.GetMsgText(ErrorText)
 		' DefaultButton2 makes Cancel the default, so two deliberate OK presses are needed before
 		' the defaults are sent.
-		Button = MsgBox(ResultText, MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.OkCancel, "VelviRel Warning")
+		Button = MsgBox(mUtil.GetMsgText("MSG0017"), MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.OkCancel, "VelviRel Warning")
 		
 		If (Button = MsgBoxResult.Ok) Then
-			ErrorText = "MSG0018"
-			Button = MsgBox(mUtil.GetMsgText(ErrorText), MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.OkCancel, "VelviRel Question")
+			Button = MsgBox(mUtil.GetMsgText("MSG0018"), MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.OkCancel, "VelviRel Question")
 			
 			If (Button = MsgBoxResult.Ok) Then
 				
@@ -273,9 +266,9 @@ local_error:
                 'reset Tag name, descriptor and date positions
                 frmVelviRel.HART.p13TagName = "FT"
                 frmVelviRel.HART.p13Descriptor = "RHE 14"
-                frmVelviRel.HART.p13DateDay = CShort(17)
-                frmVelviRel.HART.p13DateMonth = CShort(4)
-                frmVelviRel.HART.p13DateYear = CShort(7)
+                frmVelviRel.HART.p13DateDay = 17
+                frmVelviRel.HART.p13DateMonth = 4
+                frmVelviRel.HART.p13DateYear = 7
                 frmVelviRel.txtTagName.Text = frmVelviRel.HART.p13TagName
                 frmVelviRel.txtDescriptor.Text = frmVelviRel.HART.p13Descriptor
                 frmVelviRel.txtDay.Text = CStr(frmVelviRel.HART.p13DateDay)
@@ -298,8 +291,7 @@ local_error:
         ' The setup is read back so that the screen shows the device's values after the reset.
         cmdSetupDownload_Click(cmdSetupDownload, New System.EventArgs())
         'Restart
-		ErrorText = "MSG0019"
-		MsgBox(GetMsgText(ErrorText), MsgBoxStyle.Information, "VelviRel Info")
+		MsgBox(GetMsgText("MSG0019"), MsgBoxStyle.Information, "VelviRel Info")
 		m_bDownloadInProgress = False
 		
 		On Error GoTo 0
@@ -442,10 +434,8 @@ ErrHandler:
         Downloaded_cmbRange = "Select Range"
         'check the devices communication
         If frmVelviRel.IsCommunicationPossible() = False Then
-            Dim ErrorText As String
             'error NO communication
-            ErrorText = "ERR0001"
-            MsgBox(mUtil.GetMsgText(ErrorText), MsgBoxStyle.OkOnly, "VelviRel Error")
+            MsgBox(mUtil.GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
             Exit Sub
         End If
 

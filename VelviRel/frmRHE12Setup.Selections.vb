@@ -119,16 +119,13 @@ Partial Friend Class frmRHE12Setup
 	''' </summary>
 	Private Sub cmbPolling_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbPolling.SelectedIndexChanged
 		
-		Dim Msg As String
-		
 240:
 		Try
 242:		Call frmVelviRel.ScanPollingAddress()
 244:		If frmVelviRel.HART.cComError > 0 Then
-245:			Msg = "ERR0000"
 				' ERR0000 is shown and the address is left unchanged when the scan reported a
 				' communication error.
-				MsgBox(GetMsgText(Msg), MsgBoxStyle.OkOnly, "VelviRel Error")
+245:			MsgBox(GetMsgText("ERR0000"), MsgBoxStyle.OkOnly, "VelviRel Error")
 246:			Exit Sub
 			End If
 249:		If frmVelviRel.HART.cBusy = 0 Then
@@ -141,10 +138,9 @@ Partial Friend Class frmRHE12Setup
 263:
 				Loop 
 265:			If frmVelviRel.HART.cComResult = 2 Then
-266:				Msg = "ERR0001"
 					' Result 2 is treated as a failure, and cPollAddress is not updated. A polling
 					' text that is not a number fails in CShort and goes to the error handler.
-					MsgBox(GetMsgText(Msg), MsgBoxStyle.OkOnly, "VelviRel Error")
+266:				MsgBox(GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
 267:				Exit Sub
 				End If
 			
@@ -163,22 +159,17 @@ Partial Friend Class frmRHE12Setup
 	
 	Private Sub cmbRange_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbRange.SelectedIndexChanged
 		
-		Dim MsgText As String
-		Dim Msg As String
 		Dim Response As Integer
 		
 308:
 		Try
 311:		If m_bDownloadInProgress Then Exit Sub
 		
-313:		Msg = "MSG0009"
-			MsgText = GetMsgText(Msg)
-314:		Response = MsgBox(MsgText, MsgBoxStyle.Exclamation, "VelviRel Warning")
+314:		Response = MsgBox(GetMsgText("MSG0009"), MsgBoxStyle.Exclamation, "VelviRel Warning")
 		
-316:		Msg = "MSG0008"
 			' 6 is the Yes result of MsgBox. Any other answer puts back the previous range and
 			' sends nothing.
-			Response = MsgBox(GetMsgText(Msg), MsgBoxStyle.YesNo + MsgBoxStyle.Question, "VelviRel Question")
+316:		Response = MsgBox(GetMsgText("MSG0008"), MsgBoxStyle.YesNo + MsgBoxStyle.Question, "VelviRel Question")
 317:		If Response <> 6 Then
 318:			cmbRange.Text = Downloaded_cmbRange
 319:			Exit Sub
@@ -195,7 +186,7 @@ Partial Friend Class frmRHE12Setup
 328:		cmbUnits.Items.Add("kg/h  ")
 329:		cmbUnits.Items.Add("t/h   ")
 		
-331:		If frmVelviRel.HART.p00SoftwRev > CShort(4) Then 
+331:		If frmVelviRel.HART.p00SoftwRev > 4 Then
 				' Revision above 4 adds a 0.06 kg/min range, so the same range text has a
 				' different code. For example, "0 .. 6 kg/min" is +R2 here and +R1 below.
 				Select Case cmbRange.Text
@@ -385,16 +376,13 @@ Partial Friend Class frmRHE12Setup
 	''' </summary>
 	Private Sub cmbUnits_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbUnits.SelectedIndexChanged
 		
-		Dim Msg As String
-		
 534:
 		Try
 537:		If m_bDownloadInProgress Then Exit Sub
 		
 539:		If cmbRange.Text = "Select Range" Then
 540:			cmbUnits.Text = "Select Units"
-541:			Msg = "MSG0011"
-				MsgBox(GetMsgText(Msg), MsgBoxStyle.OkOnly, "VelviRel Error")
+541:			MsgBox(GetMsgText("MSG0011"), MsgBoxStyle.OkOnly, "VelviRel Error")
 542:			cmbRange.Focus()
 543:			Exit Sub
 			End If
@@ -458,17 +446,14 @@ Partial Friend Class frmRHE12Setup
 	''' </summary>
 	Private Sub cmdReadAssemblyNo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReadAssemblyNo.Click
 		
-		Dim Msg As String
-		
 652:
 		Try
 653:		Call frmVelviRel.cmdStop_Click(Nothing, New System.EventArgs())
 656:		chkReadVariables.CheckState = System.Windows.Forms.CheckState.Unchecked
 		
 658:		If frmVelviRel.HART.cComError > 0 Then
-659:			Msg = "ERR0000"
 				' The read is not attempted when a communication error is already set.
-				MsgBox(GetMsgText(Msg), MsgBoxStyle.OkOnly, "VelviRel Error")
+659:			MsgBox(GetMsgText("ERR0000"), MsgBoxStyle.OkOnly, "VelviRel Error")
 660:			Exit Sub
 			End If
 		
@@ -482,8 +467,7 @@ Partial Friend Class frmRHE12Setup
 				Loop 
 			
 678:			If frmVelviRel.HART.cComResult = 2 Then
-679:				Msg = "ERR0001"
-					MsgBox(GetMsgText(Msg), MsgBoxStyle.OkOnly, "VelviRel Error")
+679:				MsgBox(GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
 680:				Exit Sub
 				End If
 682:			If frmVelviRel.HART.cComResult = 1 Then

@@ -70,7 +70,7 @@ Partial Friend Class frmRHE12Setup
             ' calculate default Analog span value
 2330:
             ' From 100 up, the rest no longer fits one digit, so +Q0 is sent.
-            If CDbl(i1.ToString) >= 10 Then
+            If i1 >= 10 Then
 2331:
                 Command = "+Q0"
 2332:

@@ -85,7 +85,7 @@ Partial Friend Class frmVelviRel
             'loop valid PollingAddress from short 0 to 15 and wait for a valid answer
 1529:       For iTemp = 0 To 15
                 'progessbar
-1530:           frmMDIMain.staProgess0.Value = CInt(iTemp)
+1530:           frmMDIMain.staProgess0.Value = iTemp
                 'check the PollingAddress
 1532:           HART.cPollAddress = iTemp
 1534:           HART.xOffset = 0
