@@ -193,18 +193,18 @@ Friend Class frmGraph
 381:			iInterval = m_sTime
 382:		End If
 			'reset the time when the max time is reached
-384:		If iInterval >= 100 Then
+384:		If iInterval >= maxX Then
 385:			iInterval = 0
 386:			m_sTime = 0
 387:			Exit Sub
 			End If
 
 			'calc next X-coordinate
-391:		X = leftMargin + CInt(iInterval * dX / 100)
+391:		X = leftMargin + CInt(iInterval * dX / maxX)
 			'Vertical position
 
 396:		iTemp = frmVelviRel.HART.p02Current
-397:		Y = 20 + dY - (iTemp * dY / 20)
+397:		Y = topMargin + dY - (iTemp * dY / maxY)
 
 			'display  value in textbox
 399:		lblValue.Text = iTemp.ToString("0.00")
@@ -287,19 +287,19 @@ Friend Class frmGraph
 500:		For i = 0 To 9
 502:			x1 = 28
 503:			x2 = 32
-504:			Y1 = 20 + i * (dY) / 10
+504:			Y1 = topMargin + i * (dY) / 10
 505:			Y2 = Y1
 506:			grGraph.DrawLine(penGraph, x1, Y1, x2, Y2)
 507:			x1 = 10
 508:			Y1 = Y1 - 6
 				'write actual value
-509:			grGraph.DrawString((20 - (i * 2)).ToString, fontLabel, Brushes.Black, x1, Y1)
+509:			grGraph.DrawString((maxY - (i * 2)).ToString, fontLabel, Brushes.Black, x1, Y1)
 510:		Next i
 			'draw the scale X axis + Black
 511:		For i = 1 To 9
 513:			Y1 = picHeight - 20 - 4
 514:			Y2 = Y1 + 4
-515:			x1 = 30 + i * (dX) / 10
+515:			x1 = leftMargin + i * (dX) / 10
 516:			x2 = x1
 517:			grGraph.DrawLine(penGraph, x1, Y1, x2, Y2)
 518:			x1 = x1 - 8

@@ -86,7 +86,7 @@ Friend Class frmOutputTest
                 End If
 
                 ' is response ok ?
-                If .HART.cComResult = 2 Then
+                If .HART.cComResult = eHartResult.RESULT_2_ERROR Then
                     ' A result of 2 clears the flag, so FormClosed sends no second command 28.
                     Me.m_bFixedCurrentMode = False
                 End If

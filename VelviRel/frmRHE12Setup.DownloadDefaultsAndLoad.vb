@@ -257,7 +257,7 @@ local_error:
                     SendCommand(commands(Index))
                     ' A time-out stops the sequence at once. Commands sent before it have already
                     ' reached the device.
-                    If frmVelviRel.HART.cComResult = 2 Then 'time out error
+                    If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then 'time out error
                         frmVelviRelInfo.Close() ' to close the com progress
                         m_bDownloadInProgress = False
                         Exit Sub

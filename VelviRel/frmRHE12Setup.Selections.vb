@@ -137,7 +137,7 @@ Partial Friend Class frmRHE12Setup
 262:				System.Windows.Forms.Application.DoEvents()
 263:
 				Loop 
-265:			If frmVelviRel.HART.cComResult = 2 Then
+265:			If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then
 					' Result 2 is treated as a failure, and cPollAddress is not updated. A polling
 					' text that is not a number fails in CShort and goes to the error handler.
 266:				MsgBox(GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
@@ -167,10 +167,9 @@ Partial Friend Class frmRHE12Setup
 		
 314:		Response = MsgBox(GetMsgText("MSG0009"), MsgBoxStyle.Exclamation, "VelviRel Warning")
 		
-			' 6 is the Yes result of MsgBox. Any other answer puts back the previous range and
-			' sends nothing.
+			' Any answer but Yes puts back the previous range and sends nothing.
 316:		Response = MsgBox(GetMsgText("MSG0008"), MsgBoxStyle.YesNo + MsgBoxStyle.Question, "VelviRel Question")
-317:		If Response <> 6 Then
+317:		If Response <> MsgBoxResult.Yes Then
 318:			cmbRange.Text = Downloaded_cmbRange
 319:			Exit Sub
 			End If
@@ -458,7 +457,7 @@ Partial Friend Class frmRHE12Setup
 			End If
 		
 663:		If frmVelviRel.HART.cBusy = 0 Then
-665:			frmVelviRel.HART.cAction = +11
+665:			frmVelviRel.HART.cAction = eHartCommand.ACTION_11_SAVE_DATA_TO_INSTRUMENT
 667:			frmVelviRel.HART.cAction = 6
 668:			txtTransSerNum.Text = ""
 674:			Do While frmVelviRel.HART.cBusy <> 0
@@ -466,11 +465,11 @@ Partial Friend Class frmRHE12Setup
 676:
 				Loop 
 			
-678:			If frmVelviRel.HART.cComResult = 2 Then
+678:			If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then
 679:				MsgBox(GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
 680:				Exit Sub
 				End If
-682:			If frmVelviRel.HART.cComResult = 1 Then
+682:			If frmVelviRel.HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
 683:				txtTransSerNum.Text = frmVelviRel.HART.p00DeviceNumber
 684:
 				End If

@@ -36,10 +36,10 @@ Partial Friend Class frmRHE12Setup
                 Loop
 
                 ' 2 is the error result and 1 is success; any other value leaves the box empty.
-                If frmVelviRel.HART.cComResult = 2 Then
+                If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then
                     MsgBox(mUtil.GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
                     Exit Sub
-                ElseIf frmVelviRel.HART.cComResult = 1 Then
+                ElseIf frmVelviRel.HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
                     Me.txtSensSerNum.Text = frmVelviRel.HART.p14SensSerNum
                 End If
             End If
@@ -77,7 +77,7 @@ Partial Friend Class frmRHE12Setup
                     System.Windows.Forms.Application.DoEvents()
                 Loop
 
-                If frmVelviRel.HART.cComResult = 2 Then
+                If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then
                     MsgBox(mUtil.GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
                     Exit Sub
                 Else
@@ -120,7 +120,7 @@ Partial Friend Class frmRHE12Setup
                     System.Windows.Forms.Application.DoEvents()
                 Loop
 
-                If frmVelviRel.HART.cComResult = 2 Then
+                If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then
                     MsgBox(mUtil.GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
                     Exit Sub
                 End If
@@ -160,10 +160,10 @@ Partial Friend Class frmRHE12Setup
                     System.Windows.Forms.Application.DoEvents()
                 Loop
 
-                If frmVelviRel.HART.cComResult = 2 Then
+                If frmVelviRel.HART.cComResult = eHartResult.RESULT_2_ERROR Then
                     MsgBox(mUtil.GetMsgText("ERR0001"), MsgBoxStyle.OkOnly, "VelviRel Error")
                     Exit Sub
-                ElseIf frmVelviRel.HART.cComResult = 1 Then
+                ElseIf frmVelviRel.HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
                     ' CByte throws if cResponse2 is outside 0–255, and that lands in the Catch.
                     ' Each set bit adds its own entry, so a byte of &HC0 lists both malfunction
                     ' and configuration changed.
@@ -221,7 +221,7 @@ Partial Friend Class frmRHE12Setup
                 Loop
 
                 ' Only success is reported; an error result ends here without a message.
-                If frmVelviRel.HART.cComResult = 1 Then
+                If frmVelviRel.HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
                     MsgBox(mUtil.GetMsgText("MSG0012"), MsgBoxStyle.Information, "VelviRel Message")
                 End If
             End If

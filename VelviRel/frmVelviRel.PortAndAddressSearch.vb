@@ -98,7 +98,7 @@ Partial Friend Class frmVelviRel
 1544:
                 Loop
                 ' check return communication result:
-1546:           If HART.cComResult = 1 Then
+1546:           If HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
                     ' yes, all is OK, set Flag
 1547:               m_bFoundPollingAddress = True
                     ' finished the loop

@@ -25,7 +25,7 @@ Partial Friend Class frmVelviRel
 
         Try
             ' /* Communication error detected */
-            If eventArgs.iResult = 2 And Not m_bSearchPollingAddress Then
+            If eventArgs.iResult = eHartResult.RESULT_2_ERROR And Not m_bSearchPollingAddress Then
                 ' /* Stop */
                 cmdStop_Click(cmdStop, New EventArgs())
 
@@ -74,7 +74,7 @@ Partial Friend Class frmVelviRel
                                 Application.DoEvents()
                             Loop
                             ' The device now answers at 0, so the communicator follows it there.
-                            If HART.cComResult = 1 Then HART.cPollAddress = 0
+                            If HART.cComResult = eHartResult.RESULT_1_SUCCESS Then HART.cPollAddress = 0
                         End If
                     End If
                 End If

@@ -358,9 +358,9 @@ Partial Friend Class frmVelviRel
                 End While
                 ' Only result 1 counts as success. Any result other than 1 or 2 also leaves
                 ' bSuccess False.
-                If HART.cComResult = 1 Then
+                If HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
                     bSuccess = True
-                ElseIf HART.cComResult = 2 Then
+                ElseIf HART.cComResult = eHartResult.RESULT_2_ERROR Then
                     bSuccess = False
                 End If
             End If
