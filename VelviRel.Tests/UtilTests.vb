@@ -1,7 +1,7 @@
 Imports VelviRel.mUtil
 
 ''' <summary>
-''' The helpers of mUtil that the jobs rest on: language file, hex formatting, string slicing, controls.
+''' The helpers of mUtil that the forms rest on: language file, hex formatting, string slicing, controls.
 ''' </summary>
 Public Class UtilTests
 

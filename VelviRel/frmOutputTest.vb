@@ -11,7 +11,7 @@ Friend Class frmOutputTest
             ' This relies on the two-character item layout built in Load; any other text makes
             ' CSng throw, and the handler reports it.
             sngValue = CSng(cmbSetmA.Text.Substring(0, 2))
-            Send_Command_40(sngValue)
+            Set_Fixed_Current(sngValue)
             ' "##.00" gives 4 as "4.00" and 20 as "20.00".
             lblTest.Text = sngValue.ToString("##.00") & " mA"
         Catch ex As Exception
@@ -109,7 +109,7 @@ Friend Class frmOutputTest
     ''' <item>wait loop needed because of asynchronism</item>
     ''' </list>
     ''' </remarks>
-    Private Sub Send_Command_40(ByRef Data As Single)
+    Private Sub Set_Fixed_Current(ByRef Data As Single)
         Try
             ' frmVelviRel's stop handler runs first; if cComError is then above 0, no value is
             ' sent.

@@ -256,7 +256,7 @@ Partial Friend Class frmRHE12Setup
                 ' Double-check whether textbox has numeric value.
                 If IsNumeric(Me.txtTransSerNum.Text) = True Then
 
-                    ' Write serial number into csZzz Byte array as integer value
+                    ' Write serial number into the request bytes (xInt24) as integer value
                     serno = CSng(Me.txtTransSerNum.Text)
 
                     'Check range of Single
@@ -324,7 +324,7 @@ Partial Friend Class frmRHE12Setup
                 If IsNumeric(Me.txtSensSerNum.Text) = True Then
 
 
-                    ' Write serial number into csZzz Byte array as integer value
+                    ' Write serial number into the request bytes (xInt24) as integer value
                     serno = CSng(Me.txtSensSerNum.Text)
 
 
@@ -397,7 +397,7 @@ Partial Friend Class frmRHE12Setup
 	Public Sub cmdReadVariables_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReadVariables.Click
         Dim intSubLoop As Short
         Dim structVariable(3) As Single
-        Dim CheckState As Boolean
+        Dim bAutoRead As Boolean
         Dim counterAuto As Double = 0
 
         Try
@@ -416,7 +416,7 @@ Partial Friend Class frmRHE12Setup
             ' Check autocheckbox if checked
             If Me.chkReadVariables.CheckState = Windows.Forms.CheckState.Checked Then
                 Me.chkReadVariables.Focus()
-                CheckState = True
+                bAutoRead = True
             End If
 
             Do
@@ -445,7 +445,7 @@ Partial Friend Class frmRHE12Setup
                     If frmVelviRel.HART.cComResult = eHartResult.RESULT_1_SUCCESS Then
 
                         'Count readings
-                        If CheckState Then
+                        If bAutoRead Then
                             counterAuto = counterAuto + 1
                             ' Readings are counted only in auto mode, so a single read leaves the
                             ' count blank.
@@ -482,13 +482,13 @@ Partial Friend Class frmRHE12Setup
                         ' Other handlers on this form uncheck chkReadVariables, and that is what
                         ' ends this loop. The pass that notices it clears the boxes and drops the
                         ' reading it just took instead of showing it.
-                        If CheckState = True And chkReadVariables.CheckState = System.Windows.Forms.CheckState.Unchecked Then
+                        If bAutoRead = True And chkReadVariables.CheckState = System.Windows.Forms.CheckState.Unchecked Then
                             ' --- Clear the displayed text in the text box.
                             Me.txtVar_0_Slot_0.Text = ""
                             Me.txtVar_0_Slot_1.Text = ""
                             Me.txtVar_0_Slot_2.Text = ""
                             Me.txtVar_0_Slot_3.Text = ""
-                            CheckState = False
+                            bAutoRead = False
                         Else
                             ' --- Display the text.
                             Me.txtVar_0_Slot_0.Text = structVariable(0).ToString("0")
@@ -501,7 +501,7 @@ Partial Friend Class frmRHE12Setup
                     ' Lets the running transaction end and the check box be unchecked.
                     System.Windows.Forms.Application.DoEvents()
                 End If
-            Loop While CheckState = True
+            Loop While bAutoRead = True
 
         Catch excep As Exception
             GlobalErrorHandler(32005, excep, Reflection.MethodBase.GetCurrentMethod.Name, Erl(), Me)
